@@ -1,0 +1,3 @@
+<Serializable()> _
+Public Class Ping
+End Class

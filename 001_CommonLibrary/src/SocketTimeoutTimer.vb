@@ -1,0 +1,15 @@
+Imports System.Timers
+
+Public Class SocketTimeoutTimer
+    Inherits Timer
+    Public connectionNumber As Integer
+    Public Sub New(ByVal Timeout As Double)
+        MyBase.New(Timeout)
+    End Sub
+    Public Sub Restart_timeout()
+        Dispose() 'timeout occur once
+        Console.WriteLine(Now & " - Reset Timer " & connectionNumber)
+    End Sub
+
+
+End Class
