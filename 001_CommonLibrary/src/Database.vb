@@ -97,7 +97,7 @@ Public Class Database
         Dim query As String = "SELECT * FROM COMPUTER"
         If where <> Nothing Then
             If where.trim.Length > 0 Then
-                query &= " WHERE " & ManagementDate.FixSqlString(where, Nothing)
+                query &= " WHERE " & ManagementDate.ConvertDateFilter(where, Nothing)
             End If
         End If
         If query.Contains(" ORDER ") = False Then
@@ -146,7 +146,7 @@ Public Class Database
         Dim query As String = "SELECT * FROM Processor"
         If where <> Nothing Then
             If where.trim.Length > 0 Then
-                query &= " WHERE " & ManagementDate.FixSqlString(where, "Process")
+                query &= " WHERE " & ManagementDate.ConvertDateFilter(where, "Process")
             End If
         End If
 
@@ -575,7 +575,7 @@ Public Class Database
         Dim query As String = "SELECT COMPUTER.ComputerName as ComputerName, COMPUTER.Id as ComputerId , OS.* FROM COMPUTER INNER JOIN OS ON OS.Id_Computer = ComputerId"
         If where <> Nothing Then
             If where.trim.Length > 0 Then
-                query &= " WHERE " & ManagementDate.FixSqlString(where, "OS")
+                query &= " WHERE " & ManagementDate.ConvertDateFilter(where, "OS")
             End If
         End If
         query &= " GROUP BY computerName"
@@ -646,7 +646,7 @@ Public Class Database
         Dim query As String = "SELECT COMPUTER.ComputerName as ComputerName, COMPUTER.Id as ComputerId , PROCESS.* FROM COMPUTER INNER JOIN PROCESS ON PROCESS.Id_Computer = ComputerId"
         If where <> Nothing Then
             If where.trim.Length > 0 Then
-                query &= " WHERE " & ManagementDate.FixSqlString(where, "process")
+                query &= " WHERE " & ManagementDate.ConvertDateFilter(where, "process")
             End If
         End If
         If limit > 0 Then
@@ -801,7 +801,7 @@ Public Class Database
 
         If where <> Nothing Then
             If where.trim.Length > 0 Then
-                query = query & " WHERE " & ManagementDate.FixSqlString(where, Nothing)
+                query = query & " WHERE " & ManagementDate.ConvertDateFilter(where, Nothing)
             End If
         End If
         If order <> Nothing Then
@@ -910,7 +910,7 @@ Public Class Database
         Dim query As String = "SELECT COMPUTER.ComputerName as ComputerName, COMPUTER.Id as ComputerId , USER.* FROM COMPUTER  JOIN USER ON USER.Id_Computer = ComputerId"
         If where <> Nothing Then
             If where.trim.Length > 0 Then
-                query &= " WHERE " & ManagementDate.FixSqlString(where, "USER")
+                query &= " WHERE " & ManagementDate.ConvertDateFilter(where, "USER")
             End If
         End If
         If GroupBY <> Nothing Then
@@ -1521,7 +1521,7 @@ Public Class Database
 
         If where <> Nothing Then
             If where.trim.Length > 0 Then
-                query = query & " WHERE " & ManagementDate.FixSqlString(where, Nothing)
+                query = query & " WHERE " & ManagementDate.ConvertDateFilter(where, Nothing)
             End If
         End If
 

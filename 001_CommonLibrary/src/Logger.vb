@@ -9,6 +9,11 @@ Public Class Logger
         LOG_WARNING = 3
         LOG_INFO = 2
         LOG_DEBUG = 1
+        HIGH_DANGERS = LOG_ERR
+        LOW_DANGERS = LOG_WARNING
+        NOTICE = LOG_INFO
+        High = LOG_ERR
+        Low = LOG_WARNING
     End Enum
     Protected Shared instance_ As Logger = Nothing
 

@@ -2,9 +2,9 @@ Imports System.Net
 Imports System.Net.Mail
 Imports CommonLibrary
 
-Imports MigraDoc.DocumentObjectModel
-Imports MigraDoc.DocumentObjectModel.Tables
-Imports MigraDoc.Rendering
+Imports MigraDocCore.DocumentObjectModel
+Imports MigraDocCore.DocumentObjectModel.Tables
+Imports MigraDocCore.Rendering
 
 
 ''' <summary>
@@ -14,6 +14,11 @@ Imports MigraDoc.Rendering
 ''' </summary>
 Public Class Report
     Dim db As Database
+
+    Shared Sub New()
+        ' MigraDocCore loads the logo through this image source.
+        ImageSource.ImageSourceImpl = New PdfSharpCore.Utils.ImageSharpImageSource(Of SixLabors.ImageSharp.PixelFormats.Rgba32)
+    End Sub
     ''' <summary>
     ''' Sends one mail with the given file attached, using the sender and SMTP settings from the
     ''' database config. destination goes to To.Add, which accepts several addresses separated by
@@ -426,7 +431,7 @@ Public Class Report
 
         Dim header_logo As New Paragraph
         header_logo.Format.Alignment = ParagraphAlignment.Center
-        header_logo.AddImage(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png") 'Inserisco il logo
+        header_logo.AddImage(ImageSource.FromFile(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png")) 'Inserisco il logo
 
         Dim h_title As New Paragraph
         h_title.Format.Alignment = ParagraphAlignment.Center
@@ -486,7 +491,7 @@ Public Class Report
 
         ' The first argument turns on Unicode text output; fonts are embedded with the library's
         ' default setting.
-        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default)
+        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True)
         renderer.Document = document
         renderer.RenderDocument()
 
@@ -668,7 +673,7 @@ Public Class Report
 
         Dim header_logo As New Paragraph
         header_logo.Format.Alignment = ParagraphAlignment.Left
-        header_logo.AddImage(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png") 'Inserisco il logo
+        header_logo.AddImage(ImageSource.FromFile(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png")) 'Inserisco il logo
 
         Dim h_title As New Paragraph
         h_title.Format.Alignment = ParagraphAlignment.Center
@@ -692,7 +697,7 @@ Public Class Report
         header_filter.AddFormattedText("Filter: " & filters)
         section.Headers.Primary.Add(header_filter)
 
-        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default)
+        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True)
         renderer.Document = document
         renderer.RenderDocument()
 
@@ -829,7 +834,7 @@ Public Class Report
 
         Dim header_logo As New Paragraph
         header_logo.Format.Alignment = ParagraphAlignment.Left
-        header_logo.AddImage(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png") 'Inserisco il logo
+        header_logo.AddImage(ImageSource.FromFile(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png")) 'Inserisco il logo
 
         Dim h_title As New Paragraph
         h_title.Format.Alignment = ParagraphAlignment.Center
@@ -853,7 +858,7 @@ Public Class Report
         header_filter.AddFormattedText("Filter: " & filters)
         section.Headers.Primary.Add(header_filter)
 
-        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default)
+        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True)
         renderer.Document = document
         renderer.RenderDocument()
 
@@ -973,7 +978,7 @@ Public Class Report
 
         Dim header_logo As New Paragraph
         header_logo.Format.Alignment = ParagraphAlignment.Left
-        header_logo.AddImage(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png") 'Inserisco il logo
+        header_logo.AddImage(ImageSource.FromFile(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png")) 'Inserisco il logo
 
         Dim h_title As New Paragraph
         h_title.Format.Alignment = ParagraphAlignment.Center
@@ -997,7 +1002,7 @@ Public Class Report
         header_filter.AddFormattedText("Filter: " & filters)
         section.Headers.Primary.Add(header_filter)
 
-        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default)
+        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True)
         renderer.Document = document
         renderer.RenderDocument()
 
@@ -1139,7 +1144,7 @@ Public Class Report
 
         Dim header_logo As New Paragraph
         header_logo.Format.Alignment = ParagraphAlignment.Left
-        header_logo.AddImage(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png") 'Inserisco il logo
+        header_logo.AddImage(ImageSource.FromFile(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png")) 'Inserisco il logo
 
         Dim h_title As New Paragraph
         h_title.Format.Alignment = ParagraphAlignment.Center
@@ -1164,7 +1169,7 @@ Public Class Report
         header_filter.AddFormattedText("Filter: " & filters)
         section.Headers.Primary.Add(header_filter)
 
-        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default)
+        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True)
         renderer.Document = document
         renderer.RenderDocument()
 
@@ -1305,7 +1310,7 @@ Public Class Report
 
         Dim header_logo As New Paragraph
         header_logo.Format.Alignment = ParagraphAlignment.Left
-        header_logo.AddImage(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png") 'Inserisco il logo
+        header_logo.AddImage(ImageSource.FromFile(AppDomain.CurrentDomain.BaseDirectory & "zalvavia_logo.png")) 'Inserisco il logo
 
         Dim h_title As New Paragraph
         h_title.Format.Alignment = ParagraphAlignment.Center
@@ -1329,7 +1334,7 @@ Public Class Report
         header_filter.AddFormattedText("Filter: " & filters)
         section.Headers.Primary.Add(header_filter)
 
-        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default)
+        Dim renderer As PdfDocumentRenderer = New PdfDocumentRenderer(True)
         renderer.Document = document
         renderer.RenderDocument()
 

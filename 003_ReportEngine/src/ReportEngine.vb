@@ -1,9 +1,9 @@
-Imports PdfSharp
-Imports PdfSharp.Drawing
-Imports PdfSharp.Fonts
-Imports PdfSharp.Pdf
-Imports MigraDoc.DocumentObjectModel
-Imports MigraDoc.Rendering
+Imports PdfSharpCore
+Imports PdfSharpCore.Drawing
+Imports PdfSharpCore.Fonts
+Imports PdfSharpCore.Pdf
+Imports MigraDocCore.DocumentObjectModel
+Imports MigraDocCore.Rendering
 Imports CommonLibrary
 Imports System.Xml.Serialization
 Module ReportEngine
