@@ -1064,7 +1064,7 @@ Public Class Database
         cn_bak.Open()
 
         'create the original db connection       
-        Dim cn_orig As New SQLiteConnection("Data Source=" & System.AppDomain.CurrentDomain.BaseDirectory & "db.sqlite;")
+        Dim cn_orig As New SQLiteConnection(cs)
         cn_orig.Open()
 
         'backup the original database to the new in-memory db        

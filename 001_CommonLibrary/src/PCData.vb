@@ -353,10 +353,7 @@ Public Class PCData
             Dim Connection As SQLiteConnection
             Dim Adapter As SQLiteDataAdapter
             Dim dataset As New DataSet()
-            ' This path is relative, so it resolves against the process's current directory.
-            ' ReportSoftware builds its path from Application.StartupPath instead, so the two can
-            ' open different files.
-            Dim connectionString As String = "Data Source=" & ".\db.sqlite;"
+            Dim connectionString As String = "Data Source=" & Application.StartupPath & "\db.sqlite;"
             'open db connection
             Connection = New SQLiteConnection(connectionString)
 

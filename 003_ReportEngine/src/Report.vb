@@ -88,11 +88,11 @@ Public Class Report
         End Try
 
 
-        ' The backup connection is taken and Prepare_Report is run before any GetChanges call. The
-        ' connection is closed only after the loop, and every GetChanges call in between uses it.
-        Dim con = db.GetDBMemoryBackupConnection()
+        ' Prepare_Report fills the status tables before the backup copies them, and every
+        ' GetChanges call uses that copy. The connection is closed only after the loop.
         Dim prepare As Boolean
         prepare = db.Prepare_Report()
+        Dim con = db.GetDBMemoryBackupConnection()
 
         ' Computers are read once, and the same array is handed to every GetChanges call.
         Dim pcs As PCData.Computer() = db.GetComputer(Nothing)
