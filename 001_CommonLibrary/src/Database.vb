@@ -1396,8 +1396,8 @@ Public Class Database
             If rtn = 0 And ForzaA <> "0" Then
 
                 Dim parameters As New List(Of SQLiteParameter)
-                parameters.Add(New SQLiteParameter("@Id_Computer", id_computer))
-                parameters.Add(New SQLiteParameter("@Id_Software", pre & id_software))
+                parameters.Add(New SQLiteParameter("@id_computer", id_computer))
+                parameters.Add(New SQLiteParameter("@id_software", pre & id_software))
                 parameters.Add(New SQLiteParameter("@InstallLocation", ""))
 
                 parameters.Add(New SQLiteParameter("@DatePC", ManagementDate.DateTimeToEpoch(Now)))
