@@ -220,7 +220,7 @@ Module listener
             If item.frequency = "Daily" Then
                 If item.hour = Now.Hour And item.minute = Now.Minute Then
                     Dim app As String = "ReportEngine.exe"
-                    Dim PathFile = """" & AppDomain.CurrentDomain.BaseDirectory & app & """"
+                    Dim PathFile = AppDomain.CurrentDomain.BaseDirectory & app
 
                     Logger.Log(Logger.ErrorLevel.LOW_DANGERS, PathFile & " " & item.destination & " " & type)
                     Try
@@ -237,7 +237,7 @@ Module listener
             If item.frequency = "Weekly" Then
                 If item.day = Now.DayOfWeek And item.hour = Now.Hour And item.minute = Now.Minute Then
                     Dim app As String = "ReportEngine.exe"
-                    Dim PathFile = """" & AppDomain.CurrentDomain.BaseDirectory & app & """"
+                    Dim PathFile = AppDomain.CurrentDomain.BaseDirectory & app
                     Logger.Log(Logger.ErrorLevel.LOW_DANGERS, PathFile)
                     Try
                         Process.Start(PathFile, item.destination & " " & type)
@@ -253,7 +253,7 @@ Module listener
             If item.frequency = "Monthly" Then
                 If item.day = Now.Day And item.hour = Now.Hour And item.minute = Now.Minute Then
                     Dim app As String = "ReportEngine.exe"
-                    Dim PathFile = """" & AppDomain.CurrentDomain.BaseDirectory & app & """"
+                    Dim PathFile = AppDomain.CurrentDomain.BaseDirectory & app
                     Try
                         Process.Start(PathFile, item.destination & " " & type)
                     Catch ex As Exception
