@@ -96,10 +96,12 @@ Public Class Searcher
         ' Reads the machine hive first, then the current user's. Entries found in both hives are
         ' added twice.
         Using regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(keyname)
+            ' As in the current user's pass below, a machine with no Uninstall key skips the pass.
+            If TypeOf (regKey) Is RegistryKey Then
             For Each sk As String In regKey.GetSubKeyNames
                 Try
                     iSoftwareKeynum = 0
-                    Dim strDisplayName = Registry.LocalMachine.OpenSubKey(keyname).OpenSubKey(sk).GetValue("displayname")
+                    Dim strDisplayName = Registry.LocalMachine.OpenSubKey(keyname).OpenSubKey(sk).GetValue("DisplayName")
                     Dim strDisplayVersion = Registry.LocalMachine.OpenSubKey(keyname).OpenSubKey(sk).GetValue("DisplayVersion")
                     Dim strUninstallString = Registry.LocalMachine.OpenSubKey(keyname).OpenSubKey(sk).GetValue("UninstallString")
                     Dim strPublisher = Registry.LocalMachine.OpenSubKey(keyname).OpenSubKey(sk).GetValue("Publisher")
@@ -112,6 +114,7 @@ Public Class Searcher
                 Catch
                 End Try
             Next
+            End If
         End Using
 
         'current user
@@ -124,7 +127,7 @@ Public Class Searcher
                 For Each sk As String In regKeyU.GetSubKeyNames
                     Try
                         iSoftwareKeynum = 0
-                        Dim strDisplayName = Registry.CurrentUser.OpenSubKey(keyname).OpenSubKey(sk).GetValue("displayname")
+                        Dim strDisplayName = Registry.CurrentUser.OpenSubKey(keyname).OpenSubKey(sk).GetValue("DisplayName")
                         Dim strDisplayVersion = Registry.CurrentUser.OpenSubKey(keyname).OpenSubKey(sk).GetValue("DisplayVersion")
                         Dim strUninstallString = Registry.CurrentUser.OpenSubKey(keyname).OpenSubKey(sk).GetValue("UninstallString")
                         Dim strPublisher = Registry.CurrentUser.OpenSubKey(keyname).OpenSubKey(sk).GetValue("Publisher")
