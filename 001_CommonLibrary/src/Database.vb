@@ -848,7 +848,7 @@ Public Class Database
         parameters.Add(New SQLiteParameter("@L2CacheSize", Escape(L2CacheSize)))
 
         parameters.Add(New SQLiteParameter("@Name", Escape(Name)))
-        parameters.Add(New SQLiteParameter("@DatePC", Escape(DatePC)))
+        parameters.Add(New SQLiteParameter("@DatePc", Escape(DatePC)))
 
       
         Dim fart = Query(" INSERT INTO PROCESSOR (Id_Computer, DeviceID, Availability, Architecture, CpuStatus, CurrentClockSpeed, MaxClockSpeed, L2CacheSize, Name, Date) " & _
@@ -871,7 +871,7 @@ Public Class Database
         parameters.Add(New SQLiteParameter("@Label", Escape(Label)))
         parameters.Add(New SQLiteParameter("@Size", Escape(Size)))
         parameters.Add(New SQLiteParameter("@Free", Escape(Free)))
-        parameters.Add(New SQLiteParameter("@DatePC", Escape(DatePC)))
+        parameters.Add(New SQLiteParameter("@DatePc", Escape(DatePC)))
 
         Dim fart = Query(" INSERT INTO DISK (Id_Computer, Label, Size, Free, Date) " & _
                         " VALUES " & _
@@ -893,7 +893,7 @@ Public Class Database
         parameters.Add(New SQLiteParameter("@Domain", Escape(Domain)))
         parameters.Add(New SQLiteParameter("@DomainRole", Escape(DomainRole)))
         parameters.Add(New SQLiteParameter("@IP", Escape(IP)))
-        parameters.Add(New SQLiteParameter("@DatePC", Escape(DatePC)))
+        parameters.Add(New SQLiteParameter("@DatePc", Escape(DatePC)))
         Dim fart = Query(" INSERT INTO USER (Id_Computer, UserName, Domain, DomainRole, IP, Date) " & _
                          " VALUES " & _
                          " (  @Id_Computer , @UserName, @Domain, @DomainRole,  @IP, @DatePc )", _
