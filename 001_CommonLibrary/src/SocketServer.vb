@@ -94,9 +94,10 @@ Public Class SocketServer
         Try
             nBytesRec = socketData.Socket.EndReceive(asyn)
 
+            ' No bytes: the client closed the connection.
             If nBytesRec = 0 Then
-                Dim i As Integer = 0
-                i = i + 1
+                CloseConnection(socketData.ConnectionNumber)
+                Exit Sub
             End If
             If nBytesRec > 0 Then
                 Dim data(nBytesRec - 1) As Byte

@@ -339,7 +339,7 @@ Module listener
     End Sub
     Sub ServerClientDisconnected(ByVal connectionNumber As Integer)
         Try
-            db.RemoveConnected(ConnectedClientList(connectionNumber).ToString())
+            db.RemoveConnected(ConnectedClientList(connectionNumber).Split("&")(0))
         Catch ex As Exception
 
         End Try
@@ -393,7 +393,7 @@ Module listener
         Try
             Console.WriteLine(Now() & " - Check port " & portno & " to host " & hostname)
             Dim obj As New SocketClient()
-            obj.Connect(hostname, portno)
+            If Not obj.Connect(hostname, portno) Then Return False
             System.Threading.Thread.Sleep(200)
             obj.SendObject(New Ping)
             System.Threading.Thread.Sleep(2000)
