@@ -37,7 +37,11 @@ Public Class Install
     End Function
 
     Public Function Scalar(sql As String) As Object
-        Using cn As New SQLiteConnection("Data Source=" & Path.Combine(Folder, "db.sqlite"))
+        Return Scalar(Path.Combine(Folder, "db.sqlite"), sql)
+    End Function
+
+    Public Shared Function Scalar(databaseFile As String, sql As String) As Object
+        Using cn As New SQLiteConnection("Data Source=" & databaseFile)
             cn.Open()
             Using cmd As New SQLiteCommand(sql, cn)
                 Return cmd.ExecuteScalar()
