@@ -1,19 +1,8 @@
 Imports System.IO
-Imports System.Data.SQLite
 Imports System.Windows.Forms
 
 ''' <summary>R1 to R5: each report lists the rows of db.sqlite; the rules of the change reports.</summary>
 Public Class ReportTests
-
-    ''' <summary>Empties db.sqlite at the Database's own path (the test host's folder under dotnet test).</summary>
-    Public Class FreshDatabase
-        Inherits Database
-        Public Shared Function Open() As Database
-            instance_ = Nothing
-            File.Delete(Path.Combine(Application.StartupPath, "db.sqlite"))
-            Return GetInstance()
-        End Function
-    End Class
 
     ''' <summary>
     ''' PC-ONE scanned twice, two hours apart, stored through the Database methods as esegui_queue
@@ -25,9 +14,7 @@ Public Class ReportTests
         db.AddComputer("PC-ONE", "Acme", "Box 9", "x64-based PC", "8388608", t2)
         Dim pc As Long = db.Get_Last_Id_ComputerName("PC-ONE")
         db.AddOS(pc, "Debian GNU/Linux", "64-bit", "12", "/usr", t2)
-        ' AddUser belongs to the listener's store path; its row is written here directly.
-        db.Query("INSERT INTO USER (Id_Computer, UserName, Domain, DomainRole, IP, Date) VALUES (@pc, 'alice', 'WORKGROUP', 'Member', '127.0.0.1', @date)",
-                 {New SQLiteParameter("@pc", pc), New SQLiteParameter("@date", t2)})
+        db.AddUser(pc, "alice", "WORKGROUP", "Member", "127.0.0.1", t2)
         Dim bulk As String = ""
         For Each s As String() In softwares
             bulk &= db.AddSoftware(pc, s(0), s(1), s(2), "", t1)

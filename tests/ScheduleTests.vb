@@ -23,7 +23,7 @@ Public Class ScheduleTests
         smtp.Start()
         smtp.BeginOutputReadLine()
 
-        ReportTests.TwoSnapshots(ReportTests.FreshDatabase.Open())
+        ReportTests.TwoSnapshots(FreshDatabase.Open())
         Dim install As Install = ReportTests.InstallWithDatabase()
         install.Scalar("UPDATE CONFIG SET SmtpServer = '127.0.0.1', SmtpPort = " & port & ", MailFrom = 'inventory@example.org'")
         ' The first tick comes a minute after the start: keep it away from a minute's edge.
@@ -72,7 +72,7 @@ Public Class ScheduleTests
 
     <Fact>
     Public Sub PurgeDbDeletesTheRowsOlderThanTheDaysToKeep()
-        Dim db As Database = ReportTests.FreshDatabase.Open()
+        Dim db As Database = FreshDatabase.Open()
         Dim today As Integer = ManagementDate.DateTimeToEpoch(Now)
         db.GetConfig() ' as the listener starts: this leaves the connection open for AddOS
         db.AddOS(1, "eight days", "64-bit", "12", "/usr", today - 8 * 86400)
