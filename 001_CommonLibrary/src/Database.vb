@@ -1064,7 +1064,7 @@ Public Class Database
         cn_bak.Open()
 
         'create the original db connection       
-        Dim cn_orig As New SQLiteConnection("Data Source=" & System.AppDomain.CurrentDomain.BaseDirectory & "db.sqlite;")
+        Dim cn_orig As New SQLiteConnection(cs)
         cn_orig.Open()
 
         'backup the original database to the new in-memory db        
@@ -1396,8 +1396,8 @@ Public Class Database
             If rtn = 0 And ForzaA <> "0" Then
 
                 Dim parameters As New List(Of SQLiteParameter)
-                parameters.Add(New SQLiteParameter("@Id_Computer", id_computer))
-                parameters.Add(New SQLiteParameter("@Id_Software", pre & id_software))
+                parameters.Add(New SQLiteParameter("@id_computer", id_computer))
+                parameters.Add(New SQLiteParameter("@id_software", pre & id_software))
                 parameters.Add(New SQLiteParameter("@InstallLocation", ""))
 
                 parameters.Add(New SQLiteParameter("@DatePC", ManagementDate.DateTimeToEpoch(Now)))
