@@ -54,7 +54,7 @@ Partial Public Class ComputerDataGrid
 
     Public Sub PopulatingDisk(ByVal where As String)
         Dim db As Database = Database.GetInstance()
-        FormServer.computer = ManagementDate.ManagementDate(FormServer.computer, Nothing)
+        FormServer.computer = ManagementDate.ConvertDateFilter(FormServer.computer, Nothing)
         Dim computerList As Disk()
         ' In VB an empty string compares equal to Nothing, so an empty filter is passed as
         ' Nothing.
@@ -78,7 +78,7 @@ Partial Public Class ComputerDataGrid
     End Sub
     Public Sub PopulatingProcessor(ByVal where As String)
         Dim db As Database = Database.GetInstance()
-        FormServer.computer = ManagementDate.ManagementDate(FormServer.computer, Nothing)
+        FormServer.computer = ManagementDate.ConvertDateFilter(FormServer.computer, Nothing)
         Dim computerList As Processor()
         If where = Nothing Then
             computerList = db.GetProcessor(Nothing)

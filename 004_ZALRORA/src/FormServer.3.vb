@@ -4,9 +4,9 @@ Imports System.Net.Sockets
 Imports ZALRORA.LibCommon
 Imports ZALRORA.LibInterface
 
-Imports MigraDoc.DocumentObjectModel
-Imports MigraDoc.Rendering
-Imports MigraDoc.DocumentObjectModel.Tables
+Imports MigraDocCore.DocumentObjectModel
+Imports MigraDocCore.Rendering
+Imports MigraDocCore.DocumentObjectModel.Tables
 
 Partial Public Class FormServer
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,7 @@
 Option Explicit On
-Imports MigraDoc.DocumentObjectModel
-Imports MigraDoc.DocumentObjectModel.Tables
-Imports MigraDoc.Rendering
+Imports MigraDocCore.DocumentObjectModel
+Imports MigraDocCore.DocumentObjectModel.Tables
+Imports MigraDocCore.Rendering
 Imports System.Drawing.Printing
 Imports System.Runtime.Serialization.Formatters.Binary
 

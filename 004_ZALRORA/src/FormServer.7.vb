@@ -5,13 +5,13 @@ Imports System.Net.Sockets
 Imports System.IO.Directory
 Imports CommonLibrary
 Imports CommonLibrary.PCData
-Imports PdfSharp
-Imports PdfSharp.Pdf
-Imports PdfSharp.Drawing
-Imports MigraDoc
-Imports MigraDoc.DocumentObjectModel
-Imports MigraDoc.Rendering
-Imports MigraDoc.DocumentObjectModel.Tables
+Imports PdfSharpCore
+Imports PdfSharpCore.Pdf
+Imports PdfSharpCore.Drawing
+Imports MigraDocCore
+Imports MigraDocCore.DocumentObjectModel
+Imports MigraDocCore.Rendering
+Imports MigraDocCore.DocumentObjectModel.Tables
 
 
 Partial Public Class FormServer

@@ -1,12 +1,17 @@
 Imports System.Net
-Imports MigraDoc.DocumentObjectModel.Tables
-Imports MigraDoc.Rendering
-Imports MigraDoc.DocumentObjectModel
+Imports MigraDocCore.DocumentObjectModel.Tables
+Imports MigraDocCore.Rendering
+Imports MigraDocCore.DocumentObjectModel
 Imports CommonLibrary
-Imports Migradoc.DocumentObjectModel.Styles
+Imports MigraDocCore.DocumentObjectModel.Styles
 
 Public Class Report
     Dim db As Database
+
+    Shared Sub New()
+        ' MigraDocCore loads the logo through this image source.
+        ImageSource.ImageSourceImpl = New PdfSharpCore.Utils.ImageSharpImageSource(Of SixLabors.ImageSharp.PixelFormats.Rgba32)
+    End Sub
 
     Public Sub Send_Mail_Test(ByVal destination As String, ByVal attaccement As String, ByVal Type As String)
         db = Database.GetInstance
@@ -86,7 +91,7 @@ Public Class Report
         'Classe para imagem, chamando a imagem ZALVAVIA.png para o PDF
         Dim pdf_Renderer As PdfDocumentRenderer
         'Classequevairendezizaropdfcomopdf'exeperaBmp'ejpgetalD 
-        Dim table_row As MigraDoc.DocumentObjectModel.Tables.Row
+        Dim table_row As MigraDocCore.DocumentObjectModel.Tables.Row
         'Classe row, é como se fosse a classe<br>doHTML,divisoriono documento
 
         mecanismoreadw = doc.AddSection() 'Estruturando Cabeçalho,Rodapé,Paginas,etc
@@ -338,7 +343,7 @@ Public Class Report
         logo = New Paragraph
 
         logo.Format.Alignment = ParagraphAlignment.Center
-        logo.AddImage("./zalvavia_logo.png")
+        logo.AddImage(ImageSource.FromFile("./zalvavia_logo.png"))
 
         Dim title As Paragraph = New Paragraph
 
@@ -383,7 +388,7 @@ Public Class Report
         paragraph_filter.AddFormattedText("Filter: " & filter)
         mecanismoreadw.Headers.Primary.Add(paragraph_filter)
 
-        pdf_Renderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default) With {
+        pdf_Renderer = New PdfDocumentRenderer(True) With {
             .Document = doc
         }
         pdf_Renderer.RenderDocument()
@@ -429,7 +434,7 @@ Public Class Report
         'Classe para imagem, chamando a imagem ZALVAVIA.png para o PDF
         Dim pdf_Renderer As PdfDocumentRenderer
         'Classequevairendezizaropdfcomopdf'exeperaBmp'ejpgetalD 
-        Dim table_row As MigraDoc.DocumentObjectModel.Tables.Row
+        Dim table_row As MigraDocCore.DocumentObjectModel.Tables.Row
         'Classe row, é como se fosse a classe<br>doHTML,divisoriono documento
 
         doc_section = doc.AddSection() 'Estruturando Cabeçalho,Rodapé,Paginas,etc
@@ -562,7 +567,7 @@ Public Class Report
         logo = New Paragraph
 
         logo.Format.Alignment = ParagraphAlignment.Left
-        logo.AddImage("./zalvavia_logo.png")
+        logo.AddImage(ImageSource.FromFile("./zalvavia_logo.png"))
 
         Dim title As Paragraph = New Paragraph
 
@@ -587,7 +592,7 @@ Public Class Report
         paragraph_filter.AddFormattedText("Filter: " & filter)
         doc_section.Headers.Primary.Add(paragraph_filter)
 
-        pdf_Renderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default) With {
+        pdf_Renderer = New PdfDocumentRenderer(True) With {
             .Document = doc
         }
         pdf_Renderer.RenderDocument()
@@ -627,7 +632,7 @@ Public Class Report
         Dim col As Column
         Dim logo As Paragraph
         Dim pdf_Renderer As PdfDocumentRenderer
-        Dim table_row As MigraDoc.DocumentObjectModel.Tables.Row
+        Dim table_row As MigraDocCore.DocumentObjectModel.Tables.Row
 
         doc_section = doc.AddSection()
 
@@ -753,7 +758,7 @@ Public Class Report
         doc_section.Footers.Primary.Add(pag_nun)
         logo = New Paragraph
         logo.Format.Alignment = ParagraphAlignment.Left
-        logo.AddImage("./zalvavia_logo.png")
+        logo.AddImage(ImageSource.FromFile("./zalvavia_logo.png"))
         Dim title As Paragraph = New Paragraph
         title.Format.Alignment = ParagraphAlignment.Center
         title.Format.Font.Size = 12
@@ -777,7 +782,7 @@ Public Class Report
         doc_section.Headers.Primary.Add(paragraph_filter)
 
 
-        pdf_Renderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default) With {
+        pdf_Renderer = New PdfDocumentRenderer(True) With {
             .Document = doc
         }
         pdf_Renderer.RenderDocument()
@@ -816,7 +821,7 @@ Public Class Report
         Dim col As Column
         Dim logo As Paragraph
         Dim pdf_Renderer As PdfDocumentRenderer
-        Dim table_row As MigraDoc.DocumentObjectModel.Tables.Row
+        Dim table_row As MigraDocCore.DocumentObjectModel.Tables.Row
 
         doc_section = doc.AddSection()
 
@@ -918,7 +923,7 @@ Public Class Report
         doc_section.Footers.Primary.Add(pag_nun)
         logo = New Paragraph
         logo.Format.Alignment = ParagraphAlignment.Left
-        logo.AddImage("./zalvavia_logo.png")
+        logo.AddImage(ImageSource.FromFile("./zalvavia_logo.png"))
         Dim title As Paragraph = New Paragraph
         title.Format.Alignment = ParagraphAlignment.Center
         title.Format.Font.Size = 12
@@ -939,7 +944,7 @@ Public Class Report
 
         paragraph_filter.AddFormattedText("Filter: " & filter)
         doc_section.Headers.Primary.Add(paragraph_filter)
-        pdf_Renderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default) With {
+        pdf_Renderer = New PdfDocumentRenderer(True) With {
         .Document = doc
         }
         pdf_Renderer.RenderDocument()
@@ -968,7 +973,7 @@ Public Class Report
         Dim col As Column
         Dim logo As Paragraph
         Dim pdf_Renderer As PdfDocumentRenderer
-        Dim table_row As MigraDoc.DocumentObjectModel.Tables.Row
+        Dim table_row As MigraDocCore.DocumentObjectModel.Tables.Row
 
         doc_section = doc.AddSection()
 
@@ -1097,7 +1102,7 @@ Public Class Report
         doc_section.Footers.Primary.Add(pag_nun)
         logo = New Paragraph
         logo.Format.Alignment = ParagraphAlignment.Left
-        logo.AddImage("./zalvavia_logo.png")
+        logo.AddImage(ImageSource.FromFile("./zalvavia_logo.png"))
         Dim title As Paragraph = New Paragraph
         title.Format.Alignment = ParagraphAlignment.Center
         title.Format.Font.Size = 12
@@ -1119,7 +1124,7 @@ Public Class Report
 
         paragraph_filter.AddFormattedText("Filter: " & filter)
         doc_section.Headers.Primary.Add(paragraph_filter)
-        pdf_Renderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default) With {
+        pdf_Renderer = New PdfDocumentRenderer(True) With {
     .Document = doc
     }
         pdf_Renderer.RenderDocument()
@@ -1148,7 +1153,7 @@ Public Class Report
         Dim col As Column
         Dim logo As Paragraph
         Dim pdf_Renderer As PdfDocumentRenderer
-        Dim table_row As MigraDoc.DocumentObjectModel.Tables.Row
+        Dim table_row As MigraDocCore.DocumentObjectModel.Tables.Row
 
         doc_section = doc.AddSection()
 
@@ -1282,7 +1287,7 @@ Public Class Report
         doc_section.Footers.Primary.Add(pag_nun)
         logo = New Paragraph
         logo.Format.Alignment = ParagraphAlignment.Left
-        logo.AddImage("./zalvavia_logo.png")
+        logo.AddImage(ImageSource.FromFile("./zalvavia_logo.png"))
         Dim title As Paragraph = New Paragraph
         title.Format.Alignment = ParagraphAlignment.Center
         title.Format.Font.Size = 12
@@ -1304,7 +1309,7 @@ Public Class Report
         paragraph_filter.AddFormattedText("Filter: " & filter)
         doc_section.Headers.Primary.Add(paragraph_filter)
 
-        pdf_Renderer = New PdfDocumentRenderer(True, PdfSharp.Pdf.PdfFontEmbedding.Default) With {
+        pdf_Renderer = New PdfDocumentRenderer(True) With {
     .Document = doc
     }
         pdf_Renderer.RenderDocument()
