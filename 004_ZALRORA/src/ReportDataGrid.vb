@@ -38,7 +38,8 @@ Public Class ReportDataGrid
 
     Protected Overrides Sub OnSelectionChanged(ByVal e As System.EventArgs)
         MyBase.OnSelectionChanged(e)
-        If CurrentRow Is Nothing Then Return
+        ' Mono clears the selection when the window closes, after the PC grid is disposed.
+        If CurrentRow Is Nothing OrElse FormServer.ReportPCDataGrid1.IsDisposed Then Return
         Dim rs As ReportSoftware = CType(CurrentRow.Tag, ReportSoftware)
         SoftwareSelected = rs.NomeSoftware
         VersioneSelected = rs.VersioneSoftware
