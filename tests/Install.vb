@@ -50,7 +50,12 @@ Public Class Install
     End Function
 
     Public Function PdfText(pattern As String) As String
-        Dim files() As String = Directory.GetFiles(Path.Combine(Folder, "Reports"), pattern)
+        Return PdfText(Folder, pattern)
+    End Function
+
+    ''' <summary>The words of the one PDF under folder's Reports that matches pattern.</summary>
+    Public Shared Function PdfText(folder As String, pattern As String) As String
+        Dim files() As String = Directory.GetFiles(Path.Combine(folder, "Reports"), pattern)
         Assert.Single(files)
         Using pdf = UglyToad.PdfPig.PdfDocument.Open(files(0))
             Return String.Join(" ", pdf.GetPages().SelectMany(Function(p) p.GetWords()).Select(Function(w) w.Text))

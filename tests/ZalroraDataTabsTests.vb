@@ -1,0 +1,223 @@
+Imports System.ComponentModel
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+
+''' <summary>Z1-Z6, Z8, Z10: ZALRORA's data tabs show the stored rows, filter them, and print them.</summary>
+Public Class ZalroraDataTabsTests
+
+    ''' <summary>
+    ''' ReportTests' PC-ONE (OS, user, two software scans), connected, with processes of two detection
+    ''' dates; PC-TWO, scanned an hour earlier.
+    ''' </summary>
+    Private Shared Function TwoComputers(db As Database) As Integer()
+        ReportTests.TwoSnapshots(db)
+        Dim t2 As Integer = ManagementDate.DateTimeToEpoch(Now), t1 As Integer = t2 - 3600
+        db.AddComputer("PC-TWO", "Other", "Tower 2", "x86-based PC", "4194304", t1)
+        Dim one As Long = db.Get_Last_Id_ComputerName("PC-ONE"), two As Long = db.Get_Last_Id_ComputerName("PC-TWO")
+        db.AddOS(two, "Windows 7", "32-bit", "6.1", "C:\Windows", t1)
+        db.AddUser(two, "bob", "WORKGROUP", "Member", "127.0.0.2", t1)
+        db.FastWrite(db.AddProcess(one, "init", "100", t1))
+        db.FastWrite(db.AddProcess(one, "editor", "300", t2) & db.AddProcess(one, "init", "120", t2) & db.AddProcess(two, "shell", "50", t1))
+        db.AddConnected("PC-ONE", "alice", t2)
+        Return {t1, t2}
+    End Function
+
+    Private Shared Function Find(form As Form, name As String) As Control
+        Return ZalroraStartTests.Find(form, name)
+    End Function
+
+    ''' <summary>Runs one of the form's own event handlers, as its control would.</summary>
+    Private Shared Sub Raise(form As ZALRORA.FormServer, handler As String, sender As Object, e As EventArgs)
+        GetType(ZALRORA.FormServer).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {sender, e})
+    End Sub
+
+    Private Shared Function Column(grid As Control, index As Integer) As String()
+        Return CType(grid, DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(index).Value.ToString()).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub TheSelectedConnectedClientShowsItsComputer()
+        TwoComputers(FreshDatabase.Open())
+        Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
+        Try
+            form.Show()
+            Application.DoEvents()
+            Dim clients As ListView = CType(Find(form, "ListView1"), ListView)
+            Assert.Equal({"PC-ONE"}, clients.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+            Assert.Equal("1", Find(form, "Label13").Text)
+
+            clients.Items(0).Selected = True
+            Application.DoEvents()
+            Assert.Equal({"PC-ONE", "Box 9", "Acme", "x64-based PC", "8388608", "Debian GNU/Linux", "alice"},
+                         {"Label36", "Label34", "Label30", "Label38", "Label40", "Label42", "Label44"}.Select(Function(n) Find(form, n).Text).ToArray())
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheProcessesTabShowsTheSelectedComputersProcessesOfTheChosenDate()
+        Dim times() As Integer = TwoComputers(FreshDatabase.Open())
+        Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
+        Try
+            form.Show()
+            form.PopulatingListboxProcess()
+            Dim computers As ListBox = CType(Find(form, "ListBox2"), ListBox)
+            Assert.Equal({"PC-ONE", "PC-TWO"}, computers.Items.Cast(Of String)().ToArray())
+
+            computers.SelectedIndex = 0
+            Dim dates As ComboBox = CType(Find(form, "ComboBox3"), ComboBox)
+            Assert.Equal(times.Select(Function(t) ManagementDate.EpochToDateTime(t).ToString()).ToArray(), dates.Items.Cast(Of String)().ToArray())
+            Assert.Equal(1, dates.SelectedIndex)
+            Assert.Equal({"editor", "init"}, Column(Find(form, "gridProcess"), 1))
+
+            dates.SelectedIndex = 0
+            Assert.Equal({"init"}, Column(Find(form, "gridProcess"), 1))
+            Assert.Equal("100", Column(Find(form, "gridProcess"), 2).Single())
+
+            ' ComboBox5 holds the number of rows shown.
+            Find(form, "ComboBox5").Text = "1"
+            dates.SelectedIndex = 1
+            Assert.Single(Column(Find(form, "gridProcess"), 1))
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ACtrlClickOrATextFilterNarrowsATabToItsRows()
+        TwoComputers(FreshDatabase.Open())
+        Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
+        Try
+            form.Show()
+            Dim ctrlDown As New KeyEventArgs(Keys.ControlKey)
+
+            ' Computers: a Ctrl+click on a name keeps that computer.
+            Dim computers As DataGridView = CType(Find(form, "ComputerDataGrid1"), DataGridView)
+            CType(computers, ZALRORA.ComputerDataGrid).PopulatingComputer()
+            Assert.Equal({"PC-ONE", "PC-TWO"}, Column(computers, 0))
+            Raise(form, "gridComputer_KeyDown", computers, ctrlDown)
+            computers.CurrentCell = computers.Rows(1).Cells(0)
+            Assert.Equal("ComputerName = 'PC-TWO'", form.computer)
+            computers.Enabled = False
+            CType(computers, ZALRORA.ComputerDataGrid).PopulatingComputer()
+            computers.Enabled = True
+            Assert.Equal({"PC-TWO"}, Column(computers, 0))
+
+            ' OS: a date cell becomes a filter on OS.Date in epoch seconds.
+            form.PopulatingOS()
+            Dim os As DataGridView = CType(Find(form, "gridOS"), DataGridView)
+            Assert.Equal({"PC-ONE", "PC-TWO"}, Column(os, 0))
+            os.CurrentCell = os.Rows(1).Cells(5)
+            Raise(form, "gridOS_CellClick", os, New DataGridViewCellEventArgs(5, 1))
+            Assert.Equal("Date = '" & os.Rows(1).Cells(5).Value.ToString() & "'", form.os)
+            form.PopulatingOS()
+            Assert.Equal({"PC-TWO"}, Column(os, 0))
+
+            ' Processes: a name cell.
+            form.PopulatingProcess()
+            Dim processes As DataGridView = CType(Find(form, "gridProcess"), DataGridView)
+            Assert.Equal(4, processes.Rows.Count)
+            processes.CurrentCell = processes.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(1).Value.Equals("init")).Cells(1)
+            Raise(form, "DataGridView3_CellContentClick", processes, New DataGridViewCellEventArgs(1, processes.CurrentCell.RowIndex))
+            form.PopulatingProcess()
+            Assert.Equal({"init", "init"}, Column(processes, 1))
+
+            ' Users: the filter as typed in the text box.
+            form.user = "Domain = 'WORKGROUP' AND IP = '127.0.0.2'"
+            form.PopulatingUser()
+            Assert.Equal({"bob"}, Column(Find(form, "gridUser"), 1))
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SpaceApprovesTheSelectedNewProcessAndCtrlHoldsTheClickFilter()
+        Dim db As Database = FreshDatabase.Open()
+        TwoComputers(db)
+        Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
+        Try
+            form.Show()
+            Dim grid As ZALRORA.ProcessDataGrid = CType(Find(form, "ProcessDataGrid1"), ZALRORA.ProcessDataGrid)
+            grid.PopulatingReportProcess(db.GetNewProcess(form.Reportprocess, Nothing))
+            Assert.Equal({"editor", "init", "shell"}, Column(grid, 1).OrderBy(Function(n) n).ToArray())
+            Dim editor As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(1).Value.Equals("editor"))
+            grid.CurrentCell = editor.Cells(1)
+
+            Raise(form, "ProcessDataGrid1_KeyDown", grid, New KeyEventArgs(Keys.ControlKey))
+            Assert.True(form.ctrl)
+            Raise(form, "ProcessDataGrid1_KeyUp", grid, New KeyEventArgs(Keys.ControlKey))
+            Assert.False(form.ctrl)
+
+            Raise(form, "ProcessDataGrid1_KeyUp", grid, New KeyEventArgs(Keys.Space))
+            Assert.Equal(True, editor.Cells(4).Value)
+            Assert.Equal(1L, FreshDatabase.Scalar("SELECT APPROVED FROM PROCESS_APPROVED WHERE Name = 'editor'"))
+            Assert.Equal(0L, FreshDatabase.Scalar("SELECT APPROVED FROM PROCESS_APPROVED WHERE Name = 'init'"))
+            Raise(form, "ProcessDataGrid1_KeyUp", grid, New KeyEventArgs(Keys.Space))
+            Assert.Equal(False, editor.Cells(4).Value)
+            Assert.Equal(0L, FreshDatabase.Scalar("SELECT APPROVED FROM PROCESS_APPROVED WHERE Name = 'editor'"))
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs one of the printer button's branches and returns the words of the PDF it saved under
+    ''' Reports. Mono then fails to open the PDF (it runs the file itself), as the button allows.
+    ''' </summary>
+    Private Shared Function Printed(prefix As String, print As Action(Of ZALRORA.Report)) As String
+        For Each old As String In Directory.GetFiles(Path.Combine(Application.StartupPath, "Reports"), prefix & "*.pdf")
+            File.Delete(old)
+        Next
+        Try
+            print(New ZALRORA.Report())
+        Catch ex As Win32Exception
+        End Try
+        Return Install.PdfText(Application.StartupPath, prefix & "*.pdf")
+    End Function
+
+    <Fact>
+    Public Sub ThePrinterWritesTheRowsOfEachTab()
+        Dim db As Database = FreshDatabase.Open()
+        TwoComputers(db)
+        Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
+        Try
+            form.Show()
+            CType(Find(form, "ComputerDataGrid1"), ZALRORA.ComputerDataGrid).PopulatingComputer()
+            Assert.Contains("Tower 2", Printed("ReportComputers_", Sub(r) r.docToPDF_Computer()))
+            form.os = "ComputerName = 'PC-TWO'"
+            form.PopulatingOS()
+            Dim text As String = Printed("ReportOS_", Sub(r) r.docToPDF_OS())
+            Assert.Contains("Windows 7", text)
+            Assert.DoesNotContain("Debian", text)
+            form.PopulatingProcess()
+            Assert.Contains("editor", Printed("ReportProcess_", Sub(r) r.docToPDF_Process()))
+            form.PopulatingUser()
+            Assert.Contains("bob", Printed("ReportUsers_", Sub(r) r.docToPDF_User()))
+            ' The Softwares tab's rows, as PopolaDatagrid reads them.
+            form.PopulatedSoftwares.AddRange(db.GetSoftware(form.software, "Monitor DESC"))
+            Assert.Contains("Gamma Viewer", Printed("ReportSoftwares_", Sub(r) r.docToPDF_Software()))
+
+            ' SoftwaresReport: the report of each software, printed in Dialog1's layout.
+            Dim pcs As CommonLibrary.PCData.Computer() = db.GetComputer(Nothing)
+            db.Prepare_Report()
+            Dim copy = db.GetDBMemoryBackupConnection()
+            For Each software As CommonLibrary.PCData.Software In db.GetSoftware("", Nothing)
+                form.TMPSoftwareReportList.AddRange(db.GetChanges(copy, True, 99999, "", pcs, software.Id_Software))
+            Next
+            form.Set_print_option("Only New Installed Softwares")
+            text = Printed("ReportChangeSoftwares_", Sub(r) r.docToPDF_PrintReport())
+            Assert.Contains("New Installed", text)
+            Assert.Contains("Gamma Viewer", text)
+            Assert.DoesNotContain("Beta Tool", text)
+            form.Set_print_option("Only Removed Softwares")
+            text = Printed("ReportChangeSoftwares_", Sub(r) r.docToPDF_PrintReport())
+            Assert.Contains("Beta Tool", text)
+            Assert.DoesNotContain("Gamma Viewer", text)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+End Class
