@@ -124,6 +124,16 @@ Public Class ZalroraDataTabsTests
             form.PopulatingProcess()
             Assert.Equal({"init", "init"}, Column(processes, 1))
 
+            ' ProcessesReport: a date cell becomes a filter on PROCESS_APPROVED.Date.
+            Dim report As ZALRORA.ProcessDataGrid = CType(Find(form, "ProcessDataGrid1"), ZALRORA.ProcessDataGrid)
+            report.PopulatingReportProcess(Database.GetInstance().GetNewProcess(form.Reportprocess, Nothing))
+            Assert.Equal(3, report.Rows.Count)
+            report.CurrentCell = report.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(1).Value.Equals("editor")).Cells(3)
+            Raise(form, "DataGridView8_CellContentClick", report, New DataGridViewCellEventArgs(3, report.CurrentCell.RowIndex))
+            Assert.StartsWith("PROCESS_APPROVED.Date = '", form.Reportprocess)
+            report.PopulatingReportProcess(Database.GetInstance().GetNewProcess(form.Reportprocess, Nothing))
+            Assert.Equal({"editor"}, Column(report, 1))
+
             ' Users: the filter as typed in the text box.
             form.user = "Domain = 'WORKGROUP' AND IP = '127.0.0.2'"
             form.PopulatingUser()

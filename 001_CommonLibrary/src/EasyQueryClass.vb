@@ -44,21 +44,21 @@ Public Class EasyQueryClass
 
                     data = Replace(curr_date_replace, "'", "")
 
-                    If sender.ToString() = "IATSM.ProcessDataGrid" Then
+                    If sender.ToString() = "ZALRORA.ProcessDataGrid" Then
                         where = Replace(where, curr_date, "PROCESS_APPROVED.Date = '" & Date.Parse(data))
                         If Not where.ToString.EndsWith("'") Then
                             where &= "'"
                         End If
                     End If
 
-                    If sender.ToString() = "IATSM.ComputerDataGrid" Then
+                    If sender.ToString() = "ZALRORA.ComputerDataGrid" Then
                         where = Replace(where, curr_date, "Computer.Date = '" & Date.Parse(data))
                         If Not where.ToString.EndsWith("'") Then
                             where &= "'"
                         End If
                     End If
 
-                    If sender.ToString() = "IATSM.SoftwareDataGrid" Then
+                    If sender.ToString() = "ZALRORA.SoftwareDataGrid" Then
                         where = Replace(where, curr_date, "software.Date = '" & Date.Parse(data))
                         If Not where.ToString.EndsWith("'") Then
                             where &= "'"
