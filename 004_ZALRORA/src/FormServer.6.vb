@@ -729,7 +729,7 @@ Partial Public Class FormServer
 
     End Sub
 
-    Private Sub ReportDataGrid1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ReportDataGrid1.KeyUp
+    Private Sub ReportDataGrid1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ReportDataGrid1.KeyUp, ReportPCDataGrid1.KeyUp
         If e.KeyValue = Keys.ControlKey Then
             Me.ctrl = False
         End If

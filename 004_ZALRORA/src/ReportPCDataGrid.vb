@@ -33,10 +33,20 @@ Public Class ReportPCDataGrid
         pcs.AddRange(rs.GetCurrentlyInstallListPC())
         pcs.AddRange(rs.GetRemovedListPC())
         For Each pc As Computer In pcs
-            Dim i As Integer = Rows.Add(pc.ComputerName, db.Get_Last_User_Used_a_Computer(pc.Id), pc.Manufacturer, pc.Model, Not (rs.NewInstall.Contains(pc) Or rs.Removed.Contains(pc)))
-            Rows(i).Tag = pc
+            ' The row gets its PC before it is added, as adding the first row selects it.
+            Dim row As New DataGridViewRow With {.Tag = pc}
+            row.CreateCells(Me, pc.ComputerName, db.Get_Last_User_Used_a_Computer(pc.Id), pc.Manufacturer, pc.Model, Not (rs.NewInstall.Contains(pc) Or rs.Removed.Contains(pc)))
+            Rows.Add(row)
         Next
         Me.AutoResizeColumns()
+    End Sub
+
+    ''' <summary>
+    ''' The PCs chosen here are those that the Uninstall items of the grid's menu send to.
+    ''' </summary>
+    Protected Overrides Sub OnSelectionChanged(ByVal e As System.EventArgs)
+        MyBase.OnSelectionChanged(e)
+        FormServer.PC_TO_Uninstall = SelectedRows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.Tag, Computer)).ToList()
     End Sub
 
     ''' <summary>
