@@ -49,6 +49,15 @@ Public Class Install
         End Using
     End Function
 
+    ''' <summary>A TCP port that nothing on this machine listens on now.</summary>
+    Public Shared Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Return port
+    End Function
+
     Public Function PdfText(pattern As String) As String
         Return PdfText(Folder, pattern)
     End Function

@@ -8,10 +8,7 @@ Public Class ScheduleTests
     <Fact>
     Public Sub DueReportRowsMakeTheListenerStartReportEngineAndMail()
         ' Debian's aiosmtpd on a free port prints each mail it gets.
-        Dim probe As New TcpListener(IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
-        probe.Stop()
+        Dim port As Integer = Tests.Install.FreePort()
         Dim mails As New StringBuilder()
         Dim smtp As New Process()
         smtp.StartInfo = New ProcessStartInfo("/usr/bin/python3", "-u -m aiosmtpd -n -l 127.0.0.1:" & port) With {.UseShellExecute = False, .RedirectStandardOutput = True}

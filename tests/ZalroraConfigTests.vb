@@ -50,10 +50,7 @@ Public Class ZalroraConfigTests
 
     <Fact>
     Public Sub SaveWritesTheFieldsWhichTheTabReadsBackAndMailTestReachesTheSmtpServer()
-        Dim probe As New TcpListener(IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
-        probe.Stop()
+        Dim port As Integer = Install.FreePort()
         Dim smtp As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-u -m aiosmtpd -n -l 127.0.0.1:" & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim mail As String
         Try
