@@ -96,8 +96,6 @@ Public Class Searcher
         ' Reads the machine hive first, then the current user's. Entries found in both hives are
         ' added twice.
         Using regKey As RegistryKey = Registry.LocalMachine.OpenSubKey(keyname)
-            ' As in the current user's pass below, a machine with no Uninstall key skips the pass.
-            If TypeOf (regKey) Is RegistryKey Then
             For Each sk As String In regKey.GetSubKeyNames
                 Try
                     iSoftwareKeynum = 0
@@ -114,7 +112,6 @@ Public Class Searcher
                 Catch
                 End Try
             Next
-            End If
         End Using
 
         'current user

@@ -9,6 +9,8 @@ Module Agent
         AddHandler uninstalls.OnObjectReceived, AddressOf UninstallReceived
         uninstalls.Listen(18887)
 
+        ' Windows always holds the machine's Uninstall key that Searcher reads; Mono's registry starts without it.
+        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall").Close()
         Dim snapshot As New clsWMI
         snapshot.CollectData()
         Dim client As New SocketClient
