@@ -32,6 +32,18 @@ Public Class ZalroraDataTabsTests
         GetType(ZALRORA.FormServer).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {sender, e})
     End Sub
 
+    ''' <summary>
+    ''' Chooses a tab as a click on it does, so that the tab's grid is filled while it is shown. The
+    ''' licence gate then turns back to the licence tab; that turn is refused here, so the chosen tab
+    ''' stays in front.
+    ''' </summary>
+    Private Shared Sub ShowTab(form As Form, index As Integer)
+        Dim tabs As TabControl = CType(Find(form, "GridReportPCSoftware"), TabControl)
+        AddHandler tabs.Deselecting, Sub(sender, e) e.Cancel = (e.TabPageIndex = index)
+        tabs.SelectedIndex = index
+        Assert.True(tabs.TabPages(index).Visible)
+    End Sub
+
     Private Shared Function Column(grid As Control, index As Integer) As String()
         Return CType(grid, DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(index).Value.ToString()).ToArray()
     End Function
@@ -52,6 +64,47 @@ Public Class ZalroraDataTabsTests
             Assert.Equal({"PC-ONE", "Box 9", "Acme", "x64-based PC", "8388608", "Debian GNU/Linux", "alice"},
                          {"Label36", "Label34", "Label30", "Label38", "Label40", "Label42", "Label44"}.Select(Function(n) Find(form, n).Text).ToArray())
         Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheComputersTabShowsAPcsDisksThenApprovesItsSoftwareOrErasesItOnAYes()
+        Dim db As Database = FreshDatabase.Open()
+        Dim times() As Integer = TwoComputers(db)
+        Dim one As Long = db.Get_Last_Id_ComputerName("PC-ONE"), two As Long = db.Get_Last_Id_ComputerName("PC-TWO")
+        db.AddDisk(two, "C:", 536870912000L, 134217728000L, times(0))
+        db.AddProcessor(two, "CPU0", "Pentium 4", 3, 0, 1, 2400, 2400, 512, times(0))
+        Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
+        Dim questions As New List(Of String)
+        Dim answer As New Timer With {.Interval = 300}
+        AddHandler answer.Tick, Sub()
+                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                        questions.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                        box.Controls.OfType(Of Button)().Single(Function(b) b.Text.Contains("Yes")).PerformClick()
+                                    Next
+                                End Sub
+        Try
+            form.Show()
+            ShowTab(form, 1)
+            Dim computers As DataGridView = CType(Find(form, "ComputerDataGrid1"), DataGridView)
+            Assert.Equal({"PC-ONE", "PC-TWO"}, Column(computers, 0))
+            computers.CurrentCell = computers.Rows(1).Cells(0)
+            Assert.Equal({"C:", "500", "125", "25"}, CType(Find(form, "DataGridDisk"), DataGridView).Rows(0).Cells.Cast(Of DataGridViewCell)().Take(4).Select(Function(c) c.Value.ToString()).ToArray())
+            Assert.Equal({"Pentium 4"}, Column(Find(form, "DataGridProcessor"), 1))
+
+            answer.Start()
+            computers.CurrentCell = computers.Rows(0).Cells(6)
+            Assert.Equal(True, computers.Rows(0).Cells(6).Value)
+            Assert.Equal(3L, FreshDatabase.Scalar("SELECT count(*) FROM SOFTWARE_APPROVED WHERE Id_Computer = " & one))
+
+            computers.CurrentCell = computers.Rows(1).Cells(0)
+            GetType(DataGridView).GetMethod("ProcessDataGridViewKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(computers, {New KeyEventArgs(Keys.Delete)})
+            Assert.Equal({"Are you sure to Approved all software of Pc  PC-ONE ? ", "Are you sure to Delete all Data of Computer PC-TWO ?"}, questions)
+            Assert.Equal({"PC-ONE"}, Column(computers, 0))
+            Assert.Equal(0L, FreshDatabase.Scalar("SELECT (SELECT count(*) FROM COMPUTER WHERE Id = " & two & ") + (SELECT count(*) FROM DISK) + (SELECT count(*) FROM USER WHERE Id_Computer = " & two & ")"))
+        Finally
+            answer.Dispose()
             form.Close()
         End Try
     End Sub
@@ -93,22 +146,22 @@ Public Class ZalroraDataTabsTests
             form.Show()
             Dim ctrlDown As New KeyEventArgs(Keys.ControlKey)
 
-            ' Computers: a Ctrl+click on a name keeps that computer.
+            ' Computers: a Ctrl+click on a name keeps that computer, from the refresh button on.
+            ShowTab(form, 1)
             Dim computers As DataGridView = CType(Find(form, "ComputerDataGrid1"), DataGridView)
-            CType(computers, ZALRORA.ComputerDataGrid).PopulatingComputer()
             Assert.Equal({"PC-ONE", "PC-TWO"}, Column(computers, 0))
             Raise(form, "gridComputer_KeyDown", computers, ctrlDown)
             computers.CurrentCell = computers.Rows(1).Cells(0)
-            Assert.Equal("ComputerName = 'PC-TWO'", form.computer)
-            computers.Enabled = False
-            CType(computers, ZALRORA.ComputerDataGrid).PopulatingComputer()
-            computers.Enabled = True
+            Raise(form, "gridComputer_KeyUP", computers, ctrlDown)
+            Assert.Equal("ComputerName = 'PC-TWO'", Find(form, "TextBox1").Text)
+            Raise(form, "Button1_Click", Find(form, "Button1"), EventArgs.Empty)
             Assert.Equal({"PC-TWO"}, Column(computers, 0))
 
             ' OS: a date cell becomes a filter on OS.Date in epoch seconds.
             form.PopulatingOS()
             Dim os As DataGridView = CType(Find(form, "gridOS"), DataGridView)
             Assert.Equal({"PC-ONE", "PC-TWO"}, Column(os, 0))
+            Raise(form, "gridOS_KeyDown", os, ctrlDown)
             os.CurrentCell = os.Rows(1).Cells(5)
             Raise(form, "gridOS_CellClick", os, New DataGridViewCellEventArgs(5, 1))
             Assert.Equal("Date = '" & os.Rows(1).Cells(5).Value.ToString() & "'", form.os)
@@ -150,8 +203,8 @@ Public Class ZalroraDataTabsTests
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         Try
             form.Show()
+            ShowTab(form, 7)
             Dim grid As ZALRORA.ProcessDataGrid = CType(Find(form, "ProcessDataGrid1"), ZALRORA.ProcessDataGrid)
-            grid.PopulatingReportProcess(db.GetNewProcess(form.Reportprocess, Nothing))
             Assert.Equal({"editor", "init", "shell"}, Column(grid, 1).OrderBy(Function(n) n).ToArray())
             Dim editor As DataGridViewRow = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(1).Value.Equals("editor"))
             grid.CurrentCell = editor.Cells(1)

@@ -43,7 +43,11 @@ Partial Public Class ComputerDataGrid
             PcName = String.Format("{0:yyyy-MM-dd HH:mm:ss}", DateTime.Parse(ManagementDate.EpochToDateTime(pc.PcDate).ToString))
             ' Memory is added as Int64 to match the Long value type of that column, so it sorts by
             ' number and not as text.
-            Rows.Add(pc.ComputerName, pc.Manufacturer, pc.Model, pc.SystemType, Convert.ToInt64(pc.PhisycalMemory), DateTime.Parse(PcName), ApprovedComputer)
+            ' The row gets its values before it is added: the first row added becomes current, and
+            ' OnCellEnter and OnSelectionChanged read its values.
+            Dim row As New DataGridViewRow
+            row.CreateCells(Me, pc.ComputerName, pc.Manufacturer, pc.Model, pc.SystemType, Convert.ToInt64(pc.PhisycalMemory), DateTime.Parse(PcName), ApprovedComputer)
+            Rows.Add(row)
 
 
         Next 'computer
@@ -103,8 +107,17 @@ Partial Public Class ComputerDataGrid
 
         ComputerSelected = Rows(i).Cells(ComputerNameColumnIndex).Value.ToString
     End Sub
+    Private ComputerToDelete As String
+    Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+        ' Mono selects the next row, and so changes ComputerSelected, before it raises RowsRemoved:
+        ' the computer to delete is the one selected when Delete is pressed.
+        ComputerToDelete = ComputerSelected
+        ProcessDataGridViewKey = MyBase.ProcessDataGridViewKey(e)
+        ComputerToDelete = Nothing
+    End Function
     Protected Overrides Sub OnRowsRemoved(ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs)
         Try
+            ComputerSelected = ComputerToDelete
             ' Enabled is checked so that the Rows.Clear inside PopulatingComputer, run below with
             ' the grid disabled, does not prompt again for each removed row.
             If ComputerSelected <> Nothing And Me.Enabled And FormServer.Visible = True Then

@@ -29,7 +29,9 @@ Public Class ProcessDataGrid
     Public Sub PopulatingReportProcess(ByVal processList As List(Of ReportProcess))
         Rows.Clear()
         For Each proc As ReportProcess In processList
-            Rows.Add(proc.NameComputer, proc.NameProcess, Convert.ToInt64(proc.MemoryProcess), ManagementDate.EpochToDateTime(CInt(proc.DateProcess)).ToString, proc.Approved)
+            Dim row As New DataGridViewRow
+            row.CreateCells(Me, proc.NameComputer, proc.NameProcess, Convert.ToInt64(proc.MemoryProcess), ManagementDate.EpochToDateTime(CInt(proc.DateProcess)).ToString, proc.Approved)
+            Rows.Add(row)
         Next
         Me.AutoResizeColumns()
     End Sub
