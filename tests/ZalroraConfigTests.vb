@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Reflection
@@ -124,6 +125,21 @@ Public Class ZalroraConfigTests
                 Click("Button8")
                 Assert.Equal({"Schedule not Found"}, messages)
                 Assert.Equal(1L, FreshDatabase.Scalar("SELECT count(*) FROM REPORT"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InstallRecordsTheListenerAsAServiceThroughScExeAndUninstallRemovesIt()
+        Dim record As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "services", "DaemonZALVAVIA.txt")
+        Run(Sub()
+                ChooseConfigTab()
+                Assert.Equal({True, False}, {Field("Button9").Enabled, Field("Button10").Enabled})
+                Click("Button9")
+                Assert.EndsWith("ListenerZALVAVIA.exe", File.ReadAllText(record))
+                Assert.Equal({False, True}, {Field("Button9").Enabled, Field("Button10").Enabled})
+                Click("Button10")
+                Assert.False(File.Exists(record))
+                Assert.Equal({True, False}, {Field("Button9").Enabled, Field("Button10").Enabled})
             End Sub)
     End Sub
 
