@@ -27,17 +27,11 @@ Public Class ZalroraConfigTests
         Return CType(Field("ScheduleDatagrid"), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value))).ToArray()
     End Function
 
-    ''' <summary>Opens the main window on a fresh database; each message box it shows is noted and closed.</summary>
+    ''' <summary>Opens the main window on a fresh database; each message box it shows is noted and answered OK.</summary>
     Private Sub Run(test As Action)
         FreshDatabase.Open()
         form = ZalroraStartTests.MainForm()
-        Dim closer As New Timer With {.Interval = 300}
-        AddHandler closer.Tick, Sub()
-                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
-                                        messages.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                                        box.Close()
-                                    Next
-                                End Sub
+        Dim closer As Timer = ZalroraStartTests.MessageAnswerer(form, messages, "OK")
         Try
             closer.Start()
             form.Show()

@@ -77,13 +77,7 @@ Public Class ZalroraDataTabsTests
         db.AddProcessor(two, "CPU0", "Pentium 4", 3, 0, 1, 2400, 2400, 512, times(0))
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         Dim questions As New List(Of String)
-        Dim answer As New Timer With {.Interval = 300}
-        AddHandler answer.Tick, Sub()
-                                    For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
-                                        questions.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                                        box.Controls.OfType(Of Button)().Single(Function(b) b.Text.Contains("Yes")).PerformClick()
-                                    Next
-                                End Sub
+        Dim answer As Timer = ZalroraStartTests.MessageAnswerer(form, questions, "Yes")
         Try
             form.Show()
             ShowTab(form, 1)

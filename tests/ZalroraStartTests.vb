@@ -14,6 +14,21 @@ Public Class ZalroraStartTests
         Return CType(forms.GetType().GetProperty("FormServer").GetValue(forms), ZALRORA.FormServer)
     End Function
 
+    ''' <summary>
+    ''' A timer that, once started, notes the text of each message box shown over the window and
+    ''' answers it with the button whose text holds answer.
+    ''' </summary>
+    Public Shared Function MessageAnswerer(form As Form, noted As List(Of String), answer As String) As Timer
+        Dim answerer As New Timer With {.Interval = 300}
+        AddHandler answerer.Tick, Sub()
+                                      For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                          noted.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                          box.Controls.OfType(Of Button)().Single(Function(b) b.Text.Contains(answer)).PerformClick()
+                                      Next
+                                  End Sub
+        Return answerer
+    End Function
+
     Public Shared Function Find(form As Form, name As String) As Control
         Return form.Controls.Find(name, True).Single()
     End Function
