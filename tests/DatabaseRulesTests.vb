@@ -33,6 +33,12 @@ Public Class DatabaseRulesTests
         ' AlreadyExist gives the Id of a matching row, 0 for none, 999999 when the query fails.
         Assert.Equal(id, CLng(db.AlreadyExist("COMPUTER", "ComputerName = 'PC-1'")))
         Assert.Equal(0, CInt(db.AlreadyExist("COMPUTER", "ComputerName = 'PC-3'")))
+        Assert.Equal(0L, db.Get_Last_Id_ComputerName("PC-3"))
+
+        ' A user name and a disk label are stored as given, apostrophe included.
+        db.AddUser(id, "o'brien", "WORKGROUP", "Member", "127.0.0.1", 2000)
+        db.AddDisk(id, "Bob's disk", 100, 50, 2000)
+        Assert.Equal("o'brien|Bob's disk", FreshDatabase.Scalar("SELECT (SELECT UserName FROM USER) || '|' || (SELECT Label FROM DISK)"))
         Assert.Equal(999999, CInt(db.AlreadyExist("NO_SUCH_TABLE", "")))
     End Sub
 

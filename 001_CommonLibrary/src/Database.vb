@@ -134,6 +134,7 @@ Public Class Database
         Dim sqlreader As SQLiteDataReader
         sqlreader = QueryReaderStart(query)
 
+        If sqlreader Is Nothing Then Return PCs.ToArray(GetType(Disk))
         Do While sqlreader.Read
             pc = New Disk(0, sqlreader("Label"), sqlreader("Size"), sqlreader("Free"), sqlreader("Date"))
             PCs.Add(pc)
@@ -155,6 +156,7 @@ Public Class Database
         Dim sqlreader As SQLiteDataReader
         sqlreader = QueryReaderStart(query)
 
+        If sqlreader Is Nothing Then Return PCs.ToArray(GetType(Processor))
         Do While sqlreader.Read
             pc = New Processor(sqlreader("DeviceID"), sqlreader("Name"), sqlreader("Availability"), sqlreader("Architecture"), sqlreader("CpuStatus"), sqlreader("CurrentClockSpeed"), sqlreader("MaxClockSpeed"), sqlreader("L2CacheSize"), sqlreader("Date"))
             PCs.Add(pc)
@@ -172,6 +174,7 @@ Public Class Database
         Dim MsRep As New ArrayList
         Dim sqlreader As SQLite.SQLiteDataReader = QueryReaderStart(query)
         Dim list = New List(Of String)
+        If sqlreader Is Nothing Then Return list
 
         While sqlreader.Read = True
             Try
@@ -192,6 +195,7 @@ Public Class Database
         Dim MsRep As New ArrayList
         Dim sqlreader As SQLite.SQLiteDataReader = QueryReaderStart(query)
         Dim list = New List(Of String)
+        If sqlreader Is Nothing Then Return list
 
         While sqlreader.Read = True
             Try
@@ -213,6 +217,7 @@ Public Class Database
         Dim MsRep As New ArrayList
         Dim sqlreader As SQLite.SQLiteDataReader = QueryReaderStart(query)
         Dim list = New List(Of String)
+        If sqlreader Is Nothing Then Return list
 
         While sqlreader.Read = True
             Try
@@ -234,6 +239,7 @@ Public Class Database
         Dim MsRep As New ArrayList
         Dim sqlreader As SQLite.SQLiteDataReader = QueryReaderStart(query)
         Dim list = New List(Of String)
+        If sqlreader Is Nothing Then Return list
 
         While sqlreader.Read = True
             Try
@@ -309,21 +315,21 @@ Public Class Database
         Dim parameters As New List(Of SQLiteParameter)
 
         Try
-            Query("DELETE FROM PcLastScannedDate;")
-            Query("INSERT INTO PcLastScannedDate (computerid, date)" & _
-                  "	SELECT id_computer, MAX(date) FROM software_pc AS tmp GROUP BY id_computer;")
+            If Query("DELETE FROM PcLastScannedDate;") Is Nothing Then Return False
+            If Query("INSERT INTO PcLastScannedDate (computerid, date)" & _
+                  "	SELECT id_computer, MAX(date) FROM software_pc AS tmp GROUP BY id_computer;") Is Nothing Then Return False
 
-            Query("DELETE FROM PcPenultimateScannedDate;")
-            Query("INSERT INTO PcPenultimateScannedDate (computerid, date) " & _
+            If Query("DELETE FROM PcPenultimateScannedDate;") Is Nothing Then Return False
+            If Query("INSERT INTO PcPenultimateScannedDate (computerid, date) " & _
                    "SELECT a.id_computer, (Select b.date FROM software_pc b WHERE(b.id_computer = a.id_computer) GROUP BY b.date ORDER BY b.date DESC LIMIT 1, 1 ) as date " & _
-                "FROM software_pc a GROUP BY a.id_computer;")
+                "FROM software_pc a GROUP BY a.id_computer;") Is Nothing Then Return False
 
-            Query("DELETE FROM PcSoftwareStatus;")
-            Query("INSERT INTO PcSoftwareStatus (computerid, softwareid, lastscandate, penultimatescandate) " & _
+            If Query("DELETE FROM PcSoftwareStatus;") Is Nothing Then Return False
+            If Query("INSERT INTO PcSoftwareStatus (computerid, softwareid, lastscandate, penultimatescandate) " & _
                    "SELECT software_pc.id_computer, id_software, MAX(PCLastScannedDate.date), MAX(PcPenultimateScannedDate.date) " & _
                     "FROM(software_pc) LEFT JOIN PcLastScannedDate ON PcLastScannedDate.computerid = software_pc.id_computer AND PCLastScannedDate.date = software_pc.date " & _
                     "LEFT JOIN PcPenultimateScannedDate ON PcPenultimateScannedDate.computerid = software_pc.id_computer AND PcPenultimateScannedDate.date = software_pc.date " & _
-                    "GROUP BY id_computer, id_software ORDER BY id_computer, id_software, software_pc.date")
+                    "GROUP BY id_computer, id_software ORDER BY id_computer, id_software, software_pc.date") Is Nothing Then Return False
 
         Catch ex As Exception
 
@@ -347,6 +353,7 @@ Public Class Database
                                 " WHERE software_approved.id_software IS NULL and software.SoftwareName not like '%KB%' And software.Monitor = 1 and  SOFTWARE_PC.Id_Computer = " & Pc.Id
 
         Dim sqlreader As SQLite.SQLiteDataReader = QueryReaderStart(query)
+        If sqlreader Is Nothing Then Return False
 
         While sqlreader.Read = True
             count = sqlreader("Count")
@@ -373,6 +380,7 @@ Public Class Database
 
 
         Dim sqlreader As SQLite.SQLiteDataReader = QueryReaderStart(query)
+        If sqlreader Is Nothing Then Return list
 
         While sqlreader.Read = True
 
@@ -793,7 +801,7 @@ Public Class Database
 
     Public Function GetSoftware(Optional ByVal where = Nothing, Optional ByVal order = Nothing) As Software()
         Dim query As String
-        If where.ToString.Contains("ComputerName") = False Then
+        If where Is Nothing OrElse where.ToString.Contains("ComputerName") = False Then
             query = "SELECT * FROM SOFTWARE"
         Else
             query = "SELECT COMPUTER.ComputerName as ComputerName, COMPUTER.Id as ComputerId , SOFTWARE_PC.* , SOFTWARE.* FROM COMPUTER INNER JOIN SOFTWARE_PC ON SOFTWARE_PC.Id_Computer = ComputerId INNER JOIN SOFTWARE ON SOFTWARE.Id = Id_sOFTWARE"
@@ -818,7 +826,7 @@ Public Class Database
         Try
             Do While sqlreader.Read
 
-                If where.ToString.Contains("ComputerName") Then
+                If where IsNot Nothing AndAlso where.ToString.Contains("ComputerName") Then
                     pc = New Software(sqlreader("Id_Software"), sqlreader("SoftwareName"), sqlreader("SoftwareVersion"), sqlreader("Vendor"), sqlreader("Monitor"), sqlreader("Date"))
                 Else
                     pc = New Software(sqlreader("Id"), sqlreader("SoftwareName"), sqlreader("SoftwareVersion"), sqlreader("Vendor"), sqlreader("Monitor"), sqlreader("Date"))
@@ -847,7 +855,7 @@ Public Class Database
         parameters.Add(New SQLiteParameter("@MaxClockSpeed", Escape(MaxClockSpeed)))
         parameters.Add(New SQLiteParameter("@L2CacheSize", Escape(L2CacheSize)))
 
-        parameters.Add(New SQLiteParameter("@Name", Escape(Name)))
+        parameters.Add(New SQLiteParameter("@Name", Name))
         parameters.Add(New SQLiteParameter("@DatePc", Escape(DatePC)))
 
       
@@ -868,7 +876,7 @@ Public Class Database
 
         Dim parameters As New List(Of SQLiteParameter)
         parameters.Add(New SQLiteParameter("@Id_Computer", Escape(Id_Computer)))
-        parameters.Add(New SQLiteParameter("@Label", Escape(Label)))
+        parameters.Add(New SQLiteParameter("@Label", Label))
         parameters.Add(New SQLiteParameter("@Size", Escape(Size)))
         parameters.Add(New SQLiteParameter("@Free", Escape(Free)))
         parameters.Add(New SQLiteParameter("@DatePc", Escape(DatePC)))
@@ -889,7 +897,7 @@ Public Class Database
 
         Dim parameters As New List(Of SQLiteParameter)
         parameters.Add(New SQLiteParameter("@Id_Computer", Escape(Id_Computer)))
-        parameters.Add(New SQLiteParameter("@UserName", Escape(UserName)))
+        parameters.Add(New SQLiteParameter("@UserName", UserName))
         parameters.Add(New SQLiteParameter("@Domain", Escape(Domain)))
         parameters.Add(New SQLiteParameter("@DomainRole", Escape(DomainRole)))
         parameters.Add(New SQLiteParameter("@IP", Escape(IP)))
@@ -981,7 +989,7 @@ Public Class Database
         sqlreader = QueryReaderStart(query)
 
         Do While sqlreader.Read
-            RowNum = sqlreader("MAX(Id)")
+            If Not IsDBNull(sqlreader("MAX(Id)")) Then RowNum = sqlreader("MAX(Id)")
         Loop
         If RowNum = Nothing Then
             RowNum = 0
@@ -1273,7 +1281,7 @@ Public Class Database
         sqlstring.Append("LEFT JOIN software_approved AS software_approved_remotion ON software_approved_remotion.id_computer = computer.id AND software_approved_remotion.id_software = -software.id ")
         sqlstring.Append("LEFT JOIN PcSoftwareStatus ON PcSoftwareStatus.computerid = computer.id AND PcSoftwareStatus.softwareid = software.id ")
 
-        sqlstring.Append("WHERE ( software.id = " & id_softwareDaVerificare & " ) ")
+        If id_softwareDaVerificare <> 0 Then sqlstring.Append("WHERE ( software.id = " & id_softwareDaVerificare & " ) ")
         sqlstring.Append("group by software.id, computer.id ")
 
 
@@ -1283,6 +1291,7 @@ Public Class Database
         Catch ex As Exception
             Console.WriteLine(ex)
             console.writeline(sqlstring.ToString)
+            Return state
         End Try
 
 
@@ -1383,6 +1392,7 @@ Public Class Database
         Dim queryText As String = "SELECT COUNT(*) FROM SOFTWARE_APPROVED WHERE Id_Computer = " & id_computer & " AND Id_Software = " & pre & id_software
         Dim sqlreader As SQLiteDataReader
         sqlreader = QueryReaderStart(queryText)
+        If sqlreader Is Nothing Then Return False
 
         Do While sqlreader.Read
             rtn = sqlreader("COUNT(*)")
@@ -1403,10 +1413,12 @@ Public Class Database
                 parameters.Add(New SQLiteParameter("@DatePC", ManagementDate.DateTimeToEpoch(Now)))
 
                 inserted = Query("INSERT INTO SOFTWARE_APPROVED (Id_Computer,  Id_Software, InstallLocation, Date) VALUES (@id_computer,  @id_software, @InstallLocation,  @DatePC)", parameters.ToArray)
+                If inserted Is Nothing Then rtn = Nothing
                 Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "INSERT ApprovedSoftware " & id_computer & " " & id_software))
             End If
             If rtn > 0 And ForzaA <> 1 Then
                 deleted = Query("DELETE FROM SOFTWARE_APPROVED WHERE Id_Computer = '" & Escape(id_computer) & "' AND id_Software = " & pre & id_software)
+                If deleted Is Nothing Then rtn = Nothing
                 Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "DELETE ApprovedSoftware " & id_computer & " " & id_software))
             End If
         Catch ex As Exception
