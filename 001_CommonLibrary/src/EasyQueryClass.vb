@@ -6,6 +6,7 @@ Public Class EasyQueryClass
     Function AddWhere(ByVal sender, ByVal where, ByVal ctrl)
         If ctrl = True Then
             Dim value As String = sender.CurrentCell.Value
+            value = Replace(value, "'", "''")
             Dim x As Integer = sender.CurrentCellAddress.X
             Dim column As String = sender.Columns(x).Name
             If column.Contains("(KB)") Then
@@ -34,7 +35,7 @@ Public Class EasyQueryClass
             End If
             If where.Contains("Date") = True Then
 
-                Dim curr_date = where.Substring(where.IndexOf("Date"), 27)
+                Dim curr_date = Mid(where, where.IndexOf("Date") + 1, 27)
                 Dim curr_date_replace = Replace(curr_date, "Date = '", "")
                 Dim curr_date_replace_ = Replace(curr_date_replace, "'", "")
 
