@@ -23,6 +23,7 @@ Public Class Logger
 
     Protected Sub New()
         Try
+            Directory.CreateDirectory(".\logs")
             stream_ = New StreamWriter(String.Format(".\logs\log_{0:yyyyMMddHHmmss}.log", DateTime.Now))
         Catch error_ As Exception
             MessageBox.Show("Error New Log" + error_.StackTrace)
@@ -53,8 +54,8 @@ Public Class Logger
                     TypeLog = EventLogEntryType.Error
                 End If
                 Try
-                    If Not EventLog.SourceExists("Application") Then
-                        EventLog.CreateEventSource("Application", "ZALVAVIA Server")
+                    If Not EventLog.SourceExists("IT-Asset-Tool Server") Then
+                        EventLog.CreateEventSource("IT-Asset-Tool Server", "ZALVAVIA Server")
                     End If
                     Dim eventLog1 As New EventLog
                     eventLog1.Source = "IT-Asset-Tool Server"
