@@ -87,6 +87,7 @@ Public Class SocketClient
 
 
         Catch se As SocketException
+            m_clientSocket.Close()
             Return False
         End Try
         Return True
@@ -124,6 +125,7 @@ Public Class SocketClient
             End If
 
         Catch se As SocketException
+            Throw
 
         End Try
     End Sub
@@ -151,6 +153,10 @@ Public Class SocketClient
         Try
             Dim socketData As SocketPacket = asyn.AsyncState
             Dim iRx As Integer = socketData.ThisSocket.EndReceive(asyn)
+            If iRx = 0 Then
+                socketData.ThisSocket.Close()
+                Exit Sub
+            End If
             If Not OnDataReceived Is Nothing Then
                 Dim data(iRx - 1) As Byte
                 Array.Copy(socketData.DataBuffer, data, data.Length)
