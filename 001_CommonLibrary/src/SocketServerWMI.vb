@@ -67,6 +67,12 @@ Public Class SocketServerWMI
         Catch ex As Exception
 
         End Try
+        Dim old_timer As SocketTimeoutTimer = Nothing
+        If timers_.TryGetValue(connectionNumber, old_timer) Then
+            old_timer.Stop()
+            RemoveHandler old_timer.Elapsed, AddressOf OnTimedEvent
+            old_timer.Dispose()
+        End If
         timers_.Remove(connectionNumber)
 
         'database connected
