@@ -7,7 +7,8 @@ Public Class SocketTimeoutTimer
         MyBase.New(Timeout)
     End Sub
     Public Sub Restart_timeout()
-        Dispose() 'timeout occur once
+        [Stop]() 'restart the timeout from now
+        Start()
         Console.WriteLine(Now & " - Reset Timer " & connectionNumber)
     End Sub
 
