@@ -60,8 +60,8 @@ Imports Microsoft.Win32
             m_Processor = Searcher.GetProcessor()
         Catch ex As Exception
             MsgBox("Error Collecting Data" & ex.ToString)
-            If m_ProcessList.Count = Nothing Then MsgBox("m_Processor")
-            If m_ProcessList.Count = Nothing Then MsgBox("m_Processor")
+            If m_ProcessList Is Nothing OrElse m_ProcessList.Count = 0 Then MsgBox("m_Processor")
+            If m_ProcessList Is Nothing OrElse m_ProcessList.Count = 0 Then MsgBox("m_Processor")
         End Try
     End Sub
 
