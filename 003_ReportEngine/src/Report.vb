@@ -56,14 +56,17 @@ Public Class Report
             Console.WriteLine(Now() + "Email Sent")
         Catch ex As SmtpException
             Console.WriteLine(ex.Message)
+        Finally
+            mMailObj.Dispose()
+            mSmtpObj.Dispose()
         End Try
 
     End Sub
 
     ''' <summary>
     ''' Reads the db field without fetching it, so db must already be set, as docToPDF_PrintReport
-    ''' does before calling. Software ids are probed one by one from 1 up to the row count of the
-    ''' software table, so a software whose Id is above that count is never looked at.
+    ''' does before calling. Software ids are probed one by one from 1 up to the highest Id in the
+    ''' software table.
     ''' </summary>
     Public Function elabora_report() As List(Of PCData.ReportSoftware)
 
@@ -80,11 +83,15 @@ Public Class Report
         where_filter = " MONITOR = 1  AND SoftwareName NOT LIKE '%(KB%' "
 
         Try
-            ' If the count fails, total stays 0, the loop below does nothing and an empty list is
-            ' returned.
+            ' If the count fails, the error is passed on to the caller. total is then raised to
+            ' the highest Id, so ids above the row count are probed too.
             total = db.GetCount("software", Nothing)
+            Do While db.GetCount("software", " Id > " + total.ToString) > 0
+                total += 1
+            Loop
         Catch ex As Exception
             Console.WriteLine("Error Prepare")
+            Throw
         End Try
 
 
@@ -151,6 +158,7 @@ Public Class Report
             soft_result = elabora_report()
         Catch ex As Exception
             Console.WriteLine("Elabora_report report error TMP")
+            Exit Sub
         End Try
 
 
@@ -495,21 +503,20 @@ Public Class Report
         renderer.Document = document
         renderer.RenderDocument()
 
-        ' Day, month and year are joined without padding or separators, followed by minute and
-        ' second; the hour is not used. Day 7, month 3, minute 4, second 9 give "73" + year +
-        ' "_49".
-        Dim file_filename As String = "ReportChangeSoftwares_" + Today.Day.ToString + Today.Month.ToString + Today.Year.ToString + "_" + Now.Minute.ToString + Now.Second.ToString + ".pdf"
+        ' Day, month and year are joined with two, two and four digits, followed by hour, minute
+        ' and second. Day 7, month 3, 14:04:09 give "0703" + year + "_140409".
+        Dim file_filename As String = "ReportChangeSoftwares_" + Now.ToString("ddMMyyyy_HHmmss") + ".pdf"
 
         If (print_option = 0) Then
-            file_filename = "ReportNewSoftwares_" + Today.Day.ToString + Today.Month.ToString + Today.Year.ToString + "_" + Now.Minute.ToString + Now.Second.ToString + ".pdf"
+            file_filename = "ReportNewSoftwares_" + Now.ToString("ddMMyyyy_HHmmss") + ".pdf"
         End If
 
         If (print_option = 1) Then
-            file_filename = "ReportRemovedSoftwares_" + Today.Day.ToString + Today.Month.ToString + Today.Year.ToString + "_" + Now.Minute.ToString + Now.Second.ToString + ".pdf"
+            file_filename = "ReportRemovedSoftwares_" + Now.ToString("ddMMyyyy_HHmmss") + ".pdf"
         End If
 
         If (print_option = 2) Then
-            file_filename = "ReportInstalledSoftwares_" + Today.Day.ToString + Today.Month.ToString + Today.Year.ToString + "_" + Now.Minute.ToString + Now.Second.ToString + ".pdf"
+            file_filename = "ReportInstalledSoftwares_" + Now.ToString("ddMMyyyy_HHmmss") + ".pdf"
         End If
 
 
@@ -701,13 +708,13 @@ Public Class Report
         renderer.Document = document
         renderer.RenderDocument()
 
-        Dim file_filename As String = "ReportSoftwares_" + Today.Day.ToString + Today.Month.ToString + Today.Year.ToString + "_" + Now.Minute.ToString + Now.Second.ToString + ".pdf"
+        Dim file_filename As String = "ReportSoftwares_" + Now.ToString("ddMMyyyy_HHmmss") + ".pdf"
         Dim MyPath As String = AppDomain.CurrentDomain.BaseDirectory + "Reports\" + file_filename
         renderer.PdfDocument.Save(MyPath)
 
 
         Try
-            Send_Mail(destination, MyPath, "Report New Softwares")
+            Send_Mail(destination, MyPath, "Report Softwares")
         Catch ex As Exception
             Logger.Log(Logger.ErrorLevel.Low, "Error Sending Mail")
         End Try
@@ -862,7 +869,7 @@ Public Class Report
         renderer.Document = document
         renderer.RenderDocument()
 
-        Dim file_filename As String = "ReportUsers_" + Today.Day.ToString + Today.Month.ToString + Today.Year.ToString + "_" + Now.Minute.ToString + Now.Second.ToString + ".pdf"
+        Dim file_filename As String = "ReportUsers_" + Now.ToString("ddMMyyyy_HHmmss") + ".pdf"
         Dim MyPath As String = AppDomain.CurrentDomain.BaseDirectory + "Reports\" + file_filename
         renderer.PdfDocument.Save(MyPath)
 
@@ -1006,7 +1013,7 @@ Public Class Report
         renderer.Document = document
         renderer.RenderDocument()
 
-        Dim file_filename As String = "ReportProcess_" + Today.Day.ToString + Today.Month.ToString + Today.Year.ToString + "_" + Now.Minute.ToString + Now.Second.ToString + ".pdf"
+        Dim file_filename As String = "ReportProcess_" + Now.ToString("ddMMyyyy_HHmmss") + ".pdf"
         Dim MyPath As String = AppDomain.CurrentDomain.BaseDirectory + "Reports\" + file_filename
         renderer.PdfDocument.Save(MyPath)
 
@@ -1173,7 +1180,7 @@ Public Class Report
         renderer.Document = document
         renderer.RenderDocument()
 
-        Dim file_filename As String = "ReportOS_" + Today.Day.ToString + Today.Month.ToString + Today.Year.ToString + "_" + Now.Minute.ToString + Now.Second.ToString + ".pdf"
+        Dim file_filename As String = "ReportOS_" + Now.ToString("ddMMyyyy_HHmmss") + ".pdf"
         Dim MyPath As String = AppDomain.CurrentDomain.BaseDirectory + "Reports\" + file_filename
         renderer.PdfDocument.Save(MyPath)
 
@@ -1338,7 +1345,7 @@ Public Class Report
         renderer.Document = document
         renderer.RenderDocument()
 
-        Dim file_filename As String = "ReportComputers_" + Today.Day.ToString + Today.Month.ToString + Today.Year.ToString + "_" + Now.Minute.ToString + Now.Second.ToString + ".pdf"
+        Dim file_filename As String = "ReportComputers_" + Now.ToString("ddMMyyyy_HHmmss") + ".pdf"
         Dim MyPath As String = AppDomain.CurrentDomain.BaseDirectory + "Reports\" + file_filename
         renderer.PdfDocument.Save(MyPath)
 
