@@ -87,8 +87,10 @@ Public Class ZalroraDataTabsTests
             Assert.Equal({"C:", "500", "125", "25"}, CType(Find(form, "DataGridDisk"), DataGridView).Rows(0).Cells.Cast(Of DataGridViewCell)().Take(4).Select(Function(c) c.Value.ToString()).ToArray())
             Assert.Equal({"Pentium 4"}, Column(Find(form, "DataGridProcessor"), 1))
 
+            ' A click on the approval box enters its cell, then clicks it: one question, one approval.
             answer.Start()
             computers.CurrentCell = computers.Rows(0).Cells(6)
+            GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(computers, {New DataGridViewCellEventArgs(6, 0)})
             Assert.Equal(True, computers.Rows(0).Cells(6).Value)
             Assert.Equal(3L, FreshDatabase.Scalar("SELECT count(*) FROM SOFTWARE_APPROVED WHERE Id_Computer = " & one))
 

@@ -102,6 +102,8 @@ Partial Public Class ComputerDataGrid
 
     End Sub
     Protected Overrides Sub OnSelectionChanged(ByVal e As System.EventArgs)
+        MyBase.OnSelectionChanged(e)
+        If CurrentRow Is Nothing OrElse CurrentRow.IsNewRow Then Return
         Dim i As Integer
         i = CurrentRow.Index
 
@@ -139,14 +141,18 @@ Partial Public Class ComputerDataGrid
                 End If
             End If
         Catch ex As Exception
+            Me.Enabled = True
+            If ComputerSelected <> Nothing Then MessageBox.Show(ex.Message, "IT Asset Tool - Server")
         End Try
     End Sub
     Protected Overrides Sub OnCellEnter(ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
-        ' Entering a cell by keyboard runs the same logic as a mouse click.
-        OnCellClick(e)
+        ' Entering a cell by keyboard runs the same logic as a mouse click, except for the
+        ' approval column, which is handled only by the click.
+        If e.ColumnIndex <> MassiveApprovedSoftwareColumnIndex Then OnCellClick(e)
     End Sub
 
     Protected Overrides Sub OnCellClick(ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+        If CurrentRow Is Nothing OrElse CurrentRow.IsNewRow Then Return
         Dim i As Integer = CurrentRow.Index
 
         Dim ComputerName As String = Rows(i).Cells(ComputerNameColumnIndex).Value.ToString
