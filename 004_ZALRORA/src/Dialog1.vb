@@ -3,7 +3,7 @@ Public Class Dialog1
     Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         ' Sends the chosen layout text to the main window before closing, so it is set when
         ' ShowDialog returns.
-        My.Forms.FormServer.Set_print_option(Me.ComboBox1.SelectedItem.ToString())
+        My.Forms.FormServer.Set_print_option(If(Me.ComboBox1.SelectedItem Is Nothing, Nothing, Me.ComboBox1.SelectedItem.ToString()))
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
