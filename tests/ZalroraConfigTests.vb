@@ -33,8 +33,8 @@ Public Class ZalroraConfigTests
         form = ZalroraStartTests.MainForm()
         Dim closer As Timer = ZalroraStartTests.MessageAnswerer(form, messages, "OK")
         Try
+            ZalroraStartTests.Show(form)
             closer.Start()
-            form.Show()
             Application.DoEvents()
             test()
         Finally

@@ -53,7 +53,7 @@ Public Class ZalroraDataTabsTests
         TwoComputers(FreshDatabase.Open())
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         Try
-            form.Show()
+            ZalroraStartTests.Show(form)
             Application.DoEvents()
             Dim clients As ListView = CType(Find(form, "ListView1"), ListView)
             Assert.Equal({"PC-ONE"}, clients.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
@@ -79,7 +79,7 @@ Public Class ZalroraDataTabsTests
         Dim questions As New List(Of String)
         Dim answer As Timer = ZalroraStartTests.MessageAnswerer(form, questions, "Yes")
         Try
-            form.Show()
+            ZalroraStartTests.Show(form)
             ShowTab(form, 1)
             Dim computers As DataGridView = CType(Find(form, "ComputerDataGrid1"), DataGridView)
             Assert.Equal({"PC-ONE", "PC-TWO"}, Column(computers, 0))
@@ -110,7 +110,7 @@ Public Class ZalroraDataTabsTests
         Dim times() As Integer = TwoComputers(FreshDatabase.Open())
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         Try
-            form.Show()
+            ZalroraStartTests.Show(form)
             form.PopulatingListboxProcess()
             Dim computers As ListBox = CType(Find(form, "ListBox2"), ListBox)
             Assert.Equal({"PC-ONE", "PC-TWO"}, computers.Items.Cast(Of String)().ToArray())
@@ -139,7 +139,7 @@ Public Class ZalroraDataTabsTests
         TwoComputers(FreshDatabase.Open())
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         Try
-            form.Show()
+            ZalroraStartTests.Show(form)
             Dim ctrlDown As New KeyEventArgs(Keys.ControlKey)
 
             ' Computers: a Ctrl+click on a name keeps that computer, from the refresh button on.
@@ -198,7 +198,7 @@ Public Class ZalroraDataTabsTests
         TwoComputers(db)
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         Try
-            form.Show()
+            ZalroraStartTests.Show(form)
             ShowTab(form, 7)
             Dim grid As ZALRORA.ProcessDataGrid = CType(Find(form, "ProcessDataGrid1"), ZALRORA.ProcessDataGrid)
             Assert.Equal({"editor", "init", "shell"}, Column(grid, 1).OrderBy(Function(n) n).ToArray())
@@ -243,7 +243,7 @@ Public Class ZalroraDataTabsTests
         TwoComputers(db)
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         Try
-            form.Show()
+            ZalroraStartTests.Show(form)
             CType(Find(form, "ComputerDataGrid1"), ZALRORA.ComputerDataGrid).PopulatingComputer()
             Assert.Contains("Tower 2", Printed("ReportComputers_", Sub(r) r.docToPDF_Computer()))
             form.os = "ComputerName = 'PC-TWO'"

@@ -33,7 +33,7 @@ Public Class ZalroraSoftwaresReportTests
         Dim pc As Long = ReportTests.TwoSnapshots(FreshDatabase.Open())
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         Try
-            form.Show()
+            ZalroraStartTests.Show(form)
             Assert.Equal({"Alpha Editor 1/1/0", "Beta Tool 0/0/1", "Gamma Viewer 1/1/0"}, Update(form))
             Assert.Equal({"Alpha Editor", "Beta Tool", "Gamma Viewer"}, form.TMPSoftwareReportList.Select(Function(r) r.NomeSoftware))
             Assert.Equal("Update", ZalroraStartTests.Find(form, "Button3").Text)
@@ -63,7 +63,7 @@ Public Class ZalroraSoftwaresReportTests
         db.FastWrite(db.AddSoftware_PC(pc, "Security Update (KB500)", "1", "Microsoft", "reg", last))
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         Try
-            form.Show()
+            ZalroraStartTests.Show(form)
             ' Show Only Changes leaves out Alpha Editor, installed on both scans and approved; No Windows Update the KB entry.
             Assert.Equal({"Beta Tool 0/0/1", "Gamma Viewer 1/1/0"}, Update(form))
             CType(ZalroraStartTests.Find(form, "CheckBox5"), CheckBox).Checked = False
@@ -96,7 +96,7 @@ Public Class ZalroraSoftwaresReportTests
         Dim approvals As Func(Of Object) = Function() FreshDatabase.Scalar("SELECT group_concat(ComputerName) FROM (SELECT ComputerName FROM SOFTWARE_APPROVED JOIN COMPUTER ON COMPUTER.Id = Id_Computer ORDER BY ComputerName)")
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         Try
-            form.Show()
+            ZalroraStartTests.Show(form)
             Update(form)
             ClickRow(form, "ReportDataGrid1", "Gamma Viewer")
             Dim approve As ToolStripItem = Grid(form, "ReportDataGrid1").ContextMenuStrip.Items("ToolStripMenuItem1")
@@ -122,7 +122,7 @@ Public Class ZalroraSoftwaresReportTests
         Dim form As ZALRORA.FormServer = ZalroraStartTests.MainForm()
         agent.Start()
         Try
-            form.Show()
+            ZalroraStartTests.Show(form)
             Update(form)
             ClickRow(form, "ReportDataGrid1", "Gamma Viewer")
             ClickRow(form, "ReportPCDataGrid1", "PC-ONE")

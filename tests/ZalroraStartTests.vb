@@ -29,6 +29,19 @@ Public Class ZalroraStartTests
         Return answerer
     End Function
 
+    ''' <summary>
+    ''' Shows the main window. Its load starts ListenerZALVAVIA.exe from the test host's folder, which
+    ''' holds none, and says so in a box that is answered here.
+    ''' </summary>
+    Public Shared Sub Show(form As Form)
+        Dim launch As New List(Of String)
+        Using answerer As Timer = MessageAnswerer(form, launch, "OK")
+            answerer.Start()
+            form.Show()
+        End Using
+        Assert.Equal({"Listener File Not Found!!"}, launch)
+    End Sub
+
     Public Shared Function Find(form As Form, name As String) As Control
         Return form.Controls.Find(name, True).Single()
     End Function
@@ -37,7 +50,7 @@ Public Class ZalroraStartTests
     Public Sub MainWindowLoadsItsGridsAndKeepsToTheLicenceTab()
         Dim form As ZALRORA.FormServer = MainForm()
         Try
-            form.Show()
+            Show(form)
             Application.DoEvents()
             Assert.Same(form, ZALRORA.FormServer.Instance)
             Dim tabs As TabControl = CType(Find(form, "GridReportPCSoftware"), TabControl)
@@ -67,8 +80,22 @@ Public Class ZalroraStartTests
         Try
             Assert.False(zalrora.WaitForExit(15000), "ZALRORA ended at its start")
             Assert.Equal(0L, install.Scalar("SELECT count(*) FROM LICENCE"))
+            ' ZALRORA started the listener beside it, which listens on CONFIG's ServerPort.
+            Using client As New Net.Sockets.TcpClient("127.0.0.1", 18888)
+            End Using
         Finally
+            ' That listener reads ZALRORA's standard input, and ends when it closes.
+            zalrora.StandardInput.Close()
             If Not zalrora.HasExited Then zalrora.Kill()
+            For i As Integer = 1 To 100
+                Try
+                    Using client As New Net.Sockets.TcpClient("127.0.0.1", 18888)
+                    End Using
+                    Threading.Thread.Sleep(200)
+                Catch ex As Net.Sockets.SocketException
+                    Exit For
+                End Try
+            Next
         End Try
     End Sub
 

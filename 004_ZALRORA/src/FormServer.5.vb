@@ -107,13 +107,13 @@ Partial Public Class FormServer
 
         'Launch The LISTENER
 
-        Dim process1 As Process() = Process.GetProcessesByName("ListenerZALVAVIA.exe")
-        Dim process2 As Process() = Process.GetProcessesByName("ListenerZALVAVIA.vshost.exe")
-        If (process1.Length = 1 Or process2.Length = 1) Then
+        Dim process1 As Process() = Process.GetProcessesByName("ListenerZALVAVIA")
+        Dim process2 As Process() = Process.GetProcessesByName("ListenerZALVAVIA.vshost")
+        If (process1.Length = 0 And process2.Length = 0) Then
             Dim CurrentDir As String = Application.StartupPath
             Try
                 ' A missing listener executable only shows a message, and the form keeps loading.
-                System.Diagnostics.Process.Start(CurrentDir + "\ListenerZALVAVIA.exe")
+                System.Diagnostics.Process.Start(IO.Path.Combine(CurrentDir, "ListenerZALVAVIA.exe"))
             Catch ex As Exception
                 MsgBox("Listener File Not Found!!")
             End Try
@@ -127,10 +127,10 @@ Partial Public Class FormServer
         Me.UPdate_Listbox_Connected()
 
         'print the DB size
-        Dim f3 As New System.IO.FileInfo("db.sqlite")
+        Dim f3 As New System.IO.FileInfo(Application.StartupPath + "\db.sqlite")
         If f3.Exists Then
-            ' VB "/" is floating division, so 1536 bytes shows as "1.5 Kb". The relative path
-            ' resolves against the current directory.
+            ' VB "/" is floating division, so 1536 bytes shows as "1.5 Kb". The path
+            ' resolves against the startup folder.
             Label11.Text = (f3.Length / 1024) & " Kb"
         End If
 
@@ -139,8 +139,9 @@ Partial Public Class FormServer
         Try
             Label10.Text = FileVersionInfo.GetVersionInfo("ServerZALVAVIA.exe").FileVersion
 
-            Dim wc As New Net.WebClient
-            Label15.Text = wc.DownloadString("http://www.inventory-vendor.example/download/version.txt")
+            Using wc As New Net.WebClient
+                Label15.Text = wc.DownloadString("http://www.inventory-vendor.example/download/version.txt")
+            End Using
             ' Plain string comparison, so any textual difference turns the label red, not only a
             ' higher version.
             If Not Label15.Text = Label10.Text Then
