@@ -38,9 +38,9 @@ Partial Public Class FormServer
                 Try
                     Dim b As Boolean = False
 
-                    ' A computer counts as online when any ListView item's text contains its name.
+                    ' A computer counts as online when any ListView item's text equals its name.
                     For Each cmpt In ListView1.Items
-                        If cmpt.ToString.Contains(c.ComputerName) Then
+                        If cmpt.Text = c.ComputerName Then
                             b = True
                         End If
                     Next
@@ -51,9 +51,12 @@ Partial Public Class FormServer
                         Dim lastusername As String = CStr(db.Get_Last_User_Used_a_Computer(c.Id))
                         Dim user = db.GetUser("Username= '" & Replace(lastusername, "'", "''") & "' limit 1", Nothing)
                         client.Connect(user(0).IP, "18887")
-                        client.SendObject(uns)
-                        Thread.Sleep(400)
-                        client.Disconnect()
+                        Try
+                            client.SendObject(uns)
+                            Thread.Sleep(400)
+                        Finally
+                            client.Disconnect()
+                        End Try
                     Else
                         MsgBox("The selected computer is not online")
                     End If
