@@ -62,6 +62,9 @@ Public Class Report
                 End If
             End If
             Console.WriteLine(ex.Message)
+        Finally
+            msgMail.Dispose()
+            sc.Dispose()
         End Try
 
     End Sub
@@ -334,7 +337,7 @@ Public Class Report
 
         pag_nun.AddText("Pag. ")
         pag_nun.AddPageField()
-        pag_nun.AddText(" \\ ")
+        pag_nun.AddText(" \ ")
         pag_nun.AddNumPagesField()
 
         mecanismoreadw.Footers.Primary.Add(pag_nun)
@@ -393,7 +396,7 @@ Public Class Report
         }
         pdf_Renderer.RenderDocument()
 
-        filename = "ReportChangeSoftwares_" & Today.Day & Today.Month & Today.Year & "_" & Now.Minute & Now.Second & ".pdf"
+        filename = "ReportChangeSoftwares_" & Now.ToString("ddMMyyyy_HHmmss") & ".pdf"
 
         strFileName = Application.StartupPath & "\Reports\" & filename
 
@@ -558,7 +561,7 @@ Public Class Report
 
         pag_nun.AddText("Pag. ")
         pag_nun.AddPageField()
-        pag_nun.AddText(" \\ ")
+        pag_nun.AddText(" \ ")
         pag_nun.AddNumPagesField()
 
         doc_section.Footers.Primary.Add(pag_nun)
@@ -597,7 +600,7 @@ Public Class Report
         }
         pdf_Renderer.RenderDocument()
 
-        filename = "ReportSoftwares_" & Today.Day & Today.Month & Today.Year & "_" & Now.Minute & Now.Second & ".pdf"
+        filename = "ReportSoftwares_" & Now.ToString("ddMMyyyy_HHmmss") & ".pdf"
 
         strFileName = Application.StartupPath & "\Reports\" & filename
 
@@ -753,7 +756,7 @@ Public Class Report
         pag_nun.Format.Alignment = ParagraphAlignment.Right
         pag_nun.AddText("Pag. ")
         pag_nun.AddPageField()
-        pag_nun.AddText(" \\ ")
+        pag_nun.AddText(" \ ")
         pag_nun.AddNumPagesField()
         doc_section.Footers.Primary.Add(pag_nun)
         logo = New Paragraph
@@ -787,7 +790,7 @@ Public Class Report
         }
         pdf_Renderer.RenderDocument()
 
-        filename = "ReportUsers_" & Today.Day & Today.Month & Today.Year & "_" & Now.Minute & Now.Second & ".pdf"
+        filename = "ReportUsers_" & Now.ToString("ddMMyyyy_HHmmss") & ".pdf"
 
         strFileName = Application.StartupPath & "\Reports\" & filename
 
@@ -918,7 +921,7 @@ Public Class Report
         pag_nun.Format.Alignment = ParagraphAlignment.Right
         pag_nun.AddText("Pag. ")
         pag_nun.AddPageField()
-        pag_nun.AddText(" \\ ")
+        pag_nun.AddText(" \ ")
         pag_nun.AddNumPagesField()
         doc_section.Footers.Primary.Add(pag_nun)
         logo = New Paragraph
@@ -948,7 +951,7 @@ Public Class Report
         .Document = doc
         }
         pdf_Renderer.RenderDocument()
-        filename = "ReportProcess_" & Today.Day & Today.Month & Today.Year & "_" & Now.Minute & Now.Second & ".pdf"
+        filename = "ReportProcess_" & Now.ToString("ddMMyyyy_HHmmss") & ".pdf"
         strFileName = Application.StartupPath & "\Reports\" & filename
         pdf_Renderer.PdfDocument.Save(strFileName)
 
@@ -1097,7 +1100,7 @@ Public Class Report
         pag_nun.Format.Alignment = ParagraphAlignment.Right
         pag_nun.AddText("Pag. ")
         pag_nun.AddPageField()
-        pag_nun.AddText(" \\ ")
+        pag_nun.AddText(" \ ")
         pag_nun.AddNumPagesField()
         doc_section.Footers.Primary.Add(pag_nun)
         logo = New Paragraph
@@ -1128,7 +1131,7 @@ Public Class Report
     .Document = doc
     }
         pdf_Renderer.RenderDocument()
-        filename = "ReportOS_" & Today.Day & Today.Month & Today.Year & "_" & Now.Minute & Now.Second & ".pdf"
+        filename = "ReportOS_" & Now.ToString("ddMMyyyy_HHmmss") & ".pdf"
         strFileName = Application.StartupPath & "\Reports\" & filename
         pdf_Renderer.PdfDocument.Save(strFileName)
 
@@ -1282,7 +1285,7 @@ Public Class Report
         pag_nun.Format.Alignment = ParagraphAlignment.Right
         pag_nun.AddText("Pag. ")
         pag_nun.AddPageField()
-        pag_nun.AddText(" \\ ")
+        pag_nun.AddText(" \ ")
         pag_nun.AddNumPagesField()
         doc_section.Footers.Primary.Add(pag_nun)
         logo = New Paragraph
@@ -1313,7 +1316,7 @@ Public Class Report
     .Document = doc
     }
         pdf_Renderer.RenderDocument()
-        filename = "ReportComputers_" & Today.Day & Today.Month & Today.Year & "_" & Now.Minute & Now.Second & ".pdf"
+        filename = "ReportComputers_" & Now.ToString("ddMMyyyy_HHmmss") & ".pdf"
         strFileName = Application.StartupPath & "\Reports\" & filename
         pdf_Renderer.PdfDocument.Save(strFileName)
         Process.Start(strFileName)
