@@ -99,6 +99,7 @@ Public Class Report
         ' GetChanges call uses that copy. The connection is closed only after the loop.
         Dim prepare As Boolean
         prepare = db.Prepare_Report()
+        If prepare = False Then Throw New Exception("Error Prepare")
         Dim con = db.GetDBMemoryBackupConnection()
 
         ' Computers are read once, and the same array is handed to every GetChanges call.

@@ -5,8 +5,8 @@ Partial Public Class FormServer
 
     ''' <summary>
     ''' Builds the software report as the library's elabora_report does: Prepare_Report, a copy of
-    ''' the database in memory, then GetChanges for each monitored software Id up to the count of
-    ''' softwares, on the PCs of the ReportPCsoftware filter. "No Windows Update" leaves out the KB
+    ''' the database in memory, then GetChanges for each monitored software Id up to the highest
+    ''' software Id, on the PCs of the ReportPCsoftware filter. "No Windows Update" leaves out the KB
     ''' entries, "Show Only Changes" keeps a software only when it is new or removed somewhere. A
     ''' click while it runs (stop_report set, the button reads Stop) ends it with the softwares done
     ''' so far.
@@ -23,8 +23,16 @@ Partial Public Class FormServer
         If CheckBox1.Checked Then where_filter &= " AND SoftwareName NOT LIKE '%(KB%' "
         ' The count also opens the connection that Prepare_Report writes through.
         Dim total As Integer = db.GetCount("software", Nothing)
+        Do While db.GetCount("software", " Id > " & total) > 0
+            total += 1
+        Loop
 
-        db.Prepare_Report()
+        If db.Prepare_Report() = False Then
+            MsgBox("Error Prepare")
+            stop_report = False
+            Button3.Text = "Update"
+            Return
+        End If
         Dim con = db.GetDBMemoryBackupConnection()
         Dim pcs As Computer() = db.GetComputer(ReportPCsoftware)
 
