@@ -21,8 +21,12 @@ Module Agent
         client.SendObject(snapshot)
         Console.WriteLine(Now() & " - Snapshot sent for " & snapshot.GetComputer.ComputerName)
         Dim pings As New Threading.Timer(Sub()
-                                             client.SendObject(New Ping)
-                                             Console.WriteLine(Now() & " - Ping sent")
+                                             Try
+                                                 client.SendObject(New Ping)
+                                                 Console.WriteLine(Now() & " - Ping sent")
+                                             Catch ex As Exception
+                                                 Console.WriteLine(Now() & " - Ping not sent: " & ex.Message)
+                                             End Try
                                          End Sub, Nothing, 2000, 60000)
         Console.Read()
         pings.Dispose()
