@@ -394,10 +394,13 @@ Module listener
             Console.WriteLine(Now() & " - Check port " & portno & " to host " & hostname)
             Dim obj As New SocketClient()
             If Not obj.Connect(hostname, portno) Then Return False
-            System.Threading.Thread.Sleep(200)
-            obj.SendObject(New Ping)
-            System.Threading.Thread.Sleep(2000)
-            obj.Disconnect()
+            Try
+                System.Threading.Thread.Sleep(200)
+                obj.SendObject(New Ping)
+                System.Threading.Thread.Sleep(2000)
+            Finally
+                obj.Disconnect()
+            End Try
 
 
         Catch ex As Exception
