@@ -299,11 +299,11 @@ Public Class Database
 
         Dim parameters As New List(Of SQLiteParameter)
         parameters.Add(New SQLiteParameter("@value", toEncode))
-        Dim fart = Query(" INSERT INTO LICENCE (Value ) " & _
+        Dim result = Query(" INSERT INTO LICENCE (Value ) " & _
                         " VALUES " & _
                         " (  @value )", parameters.ToArray)
 
-        If fart Is Nothing Then
+        If result Is Nothing Then
             Return False
         Else
             Return True
@@ -473,7 +473,7 @@ Public Class Database
     End Function
 
     Public Function AddConnected(ComputerName, Username, DatePC) As Boolean
-        Dim fart = Nothing
+        Dim result = Nothing
 
         Dim parameters As New List(Of SQLiteParameter)
         parameters.Add(New SQLiteParameter("@ComputerName", ComputerName))
@@ -487,18 +487,18 @@ Public Class Database
 
         If already <= 0 Then
             'le faccio  necessariamente  insert
-            fart = Query("INSERT INTO CONNECTED (ComputerName,  Username,  Date) " & _
+            result = Query("INSERT INTO CONNECTED (ComputerName,  Username,  Date) " & _
                    "VALUES (@ComputerName,  @Username, @DatePC)", parameters.ToArray)
         Else
             'le faccio necessariamente update
-            fart = Query(" UPDATE CONNECTED " & _
+            result = Query(" UPDATE CONNECTED " & _
                         "SET Date = '" & Escape(DatePC) & "'" & _
                         " WHERE ComputerName = '" & Escape(ComputerName) & "'")
 
         End If
 
         Logger.Log(Logger.ErrorLevel.LOG_INFO, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "AddConnected " & ComputerName))
-        If fart Is Nothing Then
+        If result Is Nothing Then
             Return False
         Else
             Return True
@@ -515,7 +515,7 @@ Public Class Database
         Dim table As String = "COMPUTER"
         Dim where As String = "ComputerName = '" & Escape(ComputerName) & "'"
         already = AlreadyExist(table, where)
-        Dim fart = Nothing
+        Dim result = Nothing
         Dim parameters As New List(Of SQLiteParameter)
         parameters.Add(New SQLiteParameter("@ComputerName", ComputerName))
         parameters.Add(New SQLiteParameter("@Manufacturer", Manufacturer))
@@ -526,7 +526,7 @@ Public Class Database
 
         If already <= 0 Then
             'le faccio  necessariamente  insert
-            fart = Query("INSERT INTO COMPUTER (ComputerName,  Manufacturer, Model, SystemType, PhisycalMemory, Date) " & _
+            result = Query("INSERT INTO COMPUTER (ComputerName,  Manufacturer, Model, SystemType, PhisycalMemory, Date) " & _
                    "VALUES (@ComputerName,  @Manufacturer, @Model, @SystemType, @PhisycalMemory, @DatePC)", parameters.ToArray)
             Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "AddComputer " & ComputerName))
 
@@ -534,7 +534,7 @@ Public Class Database
         If already > 0 And already < 999999 Then
             ' c'è  e le faccio  necessariamente update
 
-            fart = Query(" UPDATE COMPUTER " & _
+            result = Query(" UPDATE COMPUTER " & _
                         "SET Date = '" & Escape(DatePC) & _
                         "', Manufacturer = '" & Escape(Manufacturer) & _
                         "', Model = '" & Escape(Model) & _
@@ -547,7 +547,7 @@ Public Class Database
             Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "AddComputer " & ComputerName))
 
         End If
-        If fart Is Nothing Then
+        If result Is Nothing Then
             Return False
         Else
             Return True
@@ -568,11 +568,11 @@ Public Class Database
         parameters.Add(New SQLiteParameter("@DatePC", DatePC))
 
 
-        Dim fart = Query(" INSERT INTO OS (Id_Computer, OSName, OSBit, OSVersion, WindowsDir, Date ) " & _
+        Dim result = Query(" INSERT INTO OS (Id_Computer, OSName, OSBit, OSVersion, WindowsDir, Date ) " & _
                          " VALUES " & _
                          " ( @Id_Computer, @OSName, @OSBit, @OSVersion, @WindowsDir, @DatePC )", parameters.ToArray)
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "AddOS " & Id_Computer & " " & OSName))
-        If fart Is Nothing Then
+        If result Is Nothing Then
             Return False
         Else
             Return True
@@ -613,22 +613,22 @@ Public Class Database
         parameters.Add(New SQLiteParameter("@Memory", Memory))
         parameters.Add(New SQLiteParameter("@DatePC", DatePC))
 
-        Dim fart
+        Dim result
         If IsNewProcess(Name) Then
 
-            fart = Query(" INSERT INTO PROCESS_APPROVED (Id_Computer, Name, Memory, Date, Approved ) " & _
+            result = Query(" INSERT INTO PROCESS_APPROVED (Id_Computer, Name, Memory, Date, Approved ) " & _
                          " VALUES " & _
                          " ( @Id_Computer, @Name, @Memory, @DatePC, 0 )", _
                          parameters.ToArray)
 
         End If
-        fart = Query(" INSERT INTO PROCESS (Id_Computer, Name, Memory, Date ) " & _
+        result = Query(" INSERT INTO PROCESS (Id_Computer, Name, Memory, Date ) " & _
                     " VALUES " & _
                     " ( @Id_Computer, @Name, @Memory, @DatePC )", _
                     parameters.ToArray)
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "AddProcess " & Id_Computer & " - " & Name))
 
-        If fart Is Nothing Then
+        If result Is Nothing Then
             Return False
         Else
             Return True
@@ -678,12 +678,12 @@ Public Class Database
     End Function
 
     Public Function AddSoftware_OLD(Id_Computer, NameSoftware, VersionSoftware, Vendor, RegID, DatePC) As Boolean
-        Dim fart = Nothing
+        Dim result = Nothing
         Dim already As Integer
         Dim icso
         'controllo se il software esiste 
         Dim table As String = "SOFTWARE"
-        fart = Nothing
+        result = Nothing
         Dim where As String = "SoftwareName = '" & Escape(NameSoftware) & _
                               "' and SoftwareVersion = '" & Escape(VersionSoftware) & _
                                 "' and Vendor = '" & Escape(Vendor) & "'"
@@ -700,7 +700,7 @@ Public Class Database
 
         If already <= 0 Then
             ' aggiungilo 
-            fart = Query(" INSERT INTO SOFTWARE ( SoftwareName, SoftwareVersion, Vendor, Monitor,  Date) " & _
+            result = Query(" INSERT INTO SOFTWARE ( SoftwareName, SoftwareVersion, Vendor, Monitor,  Date) " & _
                         " VALUES " & _
                         " (  @SoftwareName,  @SoftwareVersion, @Vendor, @Monitor, @DatePC )", _
                         parameters.ToArray)
@@ -721,13 +721,13 @@ Public Class Database
 
             'costruisco query con 4 parametri :id_compuer id soft reg e date  
             parameters.Add(New SQLiteParameter("@Id_Software", already))
-            fart = Query(" INSERT INTO SOFTWARE_PC ( Id_Computer, Id_Software, RegID, Date) " & _
+            result = Query(" INSERT INTO SOFTWARE_PC ( Id_Computer, Id_Software, RegID, Date) " & _
                         " VALUES " & _
                         " ( @Id_Computer, @Id_Software,  @RegID, @DatePC )", _
                         parameters.ToArray)
         End If
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "AddSoftware " & Id_Computer & " - " & NameSoftware))
-        If fart Is Nothing Then
+        If result Is Nothing Then
             Return False
         Else
             Return True
@@ -859,13 +859,13 @@ Public Class Database
         parameters.Add(New SQLiteParameter("@DatePc", Escape(DatePC)))
 
       
-        Dim fart = Query(" INSERT INTO PROCESSOR (Id_Computer, DeviceID, Availability, Architecture, CpuStatus, CurrentClockSpeed, MaxClockSpeed, L2CacheSize, Name, Date) " & _
+        Dim result = Query(" INSERT INTO PROCESSOR (Id_Computer, DeviceID, Availability, Architecture, CpuStatus, CurrentClockSpeed, MaxClockSpeed, L2CacheSize, Name, Date) " & _
                         " VALUES " & _
                         " (  @Id_Computer , @DeviceID, @Availability, @Architecture,  @CpuStatus, @CurrentClockSpeed, @MaxClockSpeed, @L2CacheSize,  @Name, @DatePc )", _
                         parameters.ToArray)
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "AddProcessor " & Id_Computer & " - " & Escape(Name)))
       
-        If fart Is Nothing Then
+        If result Is Nothing Then
             Return False
         Else
             Return True
@@ -881,12 +881,12 @@ Public Class Database
         parameters.Add(New SQLiteParameter("@Free", Escape(Free)))
         parameters.Add(New SQLiteParameter("@DatePc", Escape(DatePC)))
 
-        Dim fart = Query(" INSERT INTO DISK (Id_Computer, Label, Size, Free, Date) " & _
+        Dim result = Query(" INSERT INTO DISK (Id_Computer, Label, Size, Free, Date) " & _
                         " VALUES " & _
                         " (  @Id_Computer , @Label, @Size, @Free, @DatePc )", _
                         parameters.ToArray)
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "AddDisk " & Id_Computer & " - " & Escape(Label)))
-        If fart Is Nothing Then
+        If result Is Nothing Then
             Return False
         Else
             Return True
@@ -902,12 +902,12 @@ Public Class Database
         parameters.Add(New SQLiteParameter("@DomainRole", Escape(DomainRole)))
         parameters.Add(New SQLiteParameter("@IP", Escape(IP)))
         parameters.Add(New SQLiteParameter("@DatePc", Escape(DatePC)))
-        Dim fart = Query(" INSERT INTO USER (Id_Computer, UserName, Domain, DomainRole, IP, Date) " & _
+        Dim result = Query(" INSERT INTO USER (Id_Computer, UserName, Domain, DomainRole, IP, Date) " & _
                          " VALUES " & _
                          " (  @Id_Computer , @UserName, @Domain, @DomainRole,  @IP, @DatePc )", _
                          parameters.ToArray)
         Logger.Log(Logger.ErrorLevel.LOG_DEBUG, String.Format("{1:yyyy-MM-dd HH:mm:ss} : {2}", System.Environment.NewLine, Date.Now, "AddUser " & Id_Computer & " - " & Escape(UserName)))
-        If fart Is Nothing Then
+        If result Is Nothing Then
             Return False
         Else
             Return True
@@ -1347,12 +1347,12 @@ Public Class Database
         If dato = True Then dato = 1
         If dato = False Then dato = 0
 
-        Dim Fart = Query(" UPDATE SOFTWARE" & _
+        Dim result = Query(" UPDATE SOFTWARE" & _
                        " SET MONITOR = '" & Escape(dato) & _
                        "' WHERE SOFTWARE.Id = " & id)
 
         Connessione_.Close()
-        If Fart Is Nothing Then
+        If result Is Nothing Then
             Return False
         Else
             Return True
@@ -1857,7 +1857,7 @@ Public Class Database
             Query("CREATE  TABLE DBVERSION (Id INTEGER PRIMARY KEY  AUTOINCREMENT  NOT NULL  UNIQUE , DBVersion INTEGER)")
             Dim parameters As New List(Of SQLiteParameter)
             parameters.Add(New SQLiteParameter("@version", version))
-            Dim fart = Query("INSERT INTO DBVERSION (DBVersion) VALUES  (@version)", parameters.ToArray)
+            Dim result = Query("INSERT INTO DBVERSION (DBVersion) VALUES  (@version)", parameters.ToArray)
 
         Else
             queryText = "SELECT DBVersion  FROM DBVERSION "
@@ -1880,7 +1880,7 @@ Public Class Database
     End Function
 
     Public Function UpdateDB(ByVal Version)
-        Dim vecchiamicanumeroparziale As Integer = 0
+        Dim upgradePass As Integer = 0
         Do
 
 
@@ -1895,8 +1895,8 @@ Public Class Database
             End If
 
             Version = GetDbVersion()
-            vecchiamicanumeroparziale += 1
-        Loop While vecchiamicanumeroparziale <= 10
+            upgradePass += 1
+        Loop While upgradePass <= 10
         Return Version
     End Function
 
