@@ -75,7 +75,7 @@ Public Class Report
         ' Declares
         Dim strFileName As String
         Dim filename As String
-        Dim mecanismoreadw As Section 'Classe para smembros, cabecalho ,rodapes e tal
+        Dim doc_section As Section 'Classe para smembros, cabecalho ,rodapes e tal
         Dim date_paragraph As Paragraph 'Classe para texto, fixar texto com a data atual
 
         'Classe para texto, fixar texto com a data atual
@@ -97,7 +97,7 @@ Public Class Report
         Dim table_row As MigraDocCore.DocumentObjectModel.Tables.Row
         'Classe row, é como se fosse a classe<br>doHTML,divisoriono documento
 
-        mecanismoreadw = doc.AddSection() 'Estruturando Cabeçalho,Rodapé,Paginas,etc
+        doc_section = doc.AddSection() 'Estruturando Cabeçalho,Rodapé,Paginas,etc
 
         doc.DefaultPageSetup.LeftMargin = "20" 'Deixa margens
 
@@ -109,7 +109,7 @@ Public Class Report
 
         doc.DefaultPageSetup.TopMargin = "135" ' Margem superior do pdf 
         main_table = New Table
-        main_table = mecanismoreadw.AddTable()
+        main_table = doc_section.AddTable()
 
         ''sem margens nas tabelas
         main_table.BottomPadding = "0"
@@ -328,7 +328,7 @@ Public Class Report
             End If
         Next
 
-        mecanismoreadw.AddTable()
+        doc_section.AddTable()
 
         Dim pag_nun As Paragraph = New Paragraph
 
@@ -340,7 +340,7 @@ Public Class Report
         pag_nun.AddText(" \ ")
         pag_nun.AddNumPagesField()
 
-        mecanismoreadw.Footers.Primary.Add(pag_nun)
+        doc_section.Footers.Primary.Add(pag_nun)
 
 
         logo = New Paragraph
@@ -384,12 +384,12 @@ Public Class Report
             End If
         End If
 
-        mecanismoreadw.Headers.Primary.Add(date_paragraph)
-        mecanismoreadw.Headers.Primary.Add(logo)
-        mecanismoreadw.Headers.Primary.Add(title)
+        doc_section.Headers.Primary.Add(date_paragraph)
+        doc_section.Headers.Primary.Add(logo)
+        doc_section.Headers.Primary.Add(title)
 
         paragraph_filter.AddFormattedText("Filter: " & filter)
-        mecanismoreadw.Headers.Primary.Add(paragraph_filter)
+        doc_section.Headers.Primary.Add(paragraph_filter)
 
         pdf_Renderer = New PdfDocumentRenderer(True) With {
             .Document = doc
