@@ -16,7 +16,7 @@ Friend Class FreshDatabase
     End Function
 End Class
 
-''' <summary>C3: the Database rules that storing a snapshot rests on.</summary>
+''' <summary>The Database rules that storing a snapshot rests on.</summary>
 Public Class DatabaseRulesTests
 
     <Fact>

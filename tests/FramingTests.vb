@@ -1,4 +1,4 @@
-''' <summary>C2: objects framed as an 8-byte length then BinaryFormatter bytes, reassembled across packets.</summary>
+''' <summary>Objects framed as an 8-byte length then BinaryFormatter bytes, reassembled across packets.</summary>
 Public Class FramingTests
 
     Private Shared Function Frames(ParamArray objects() As Object) As Byte()

@@ -3,7 +3,7 @@ Imports System.Net.Sockets
 Imports System.Reflection
 Imports Microsoft.Win32
 
-''' <summary>L2 to L4, L7 and L8: the listener stores what the agent stand-in sends, and keeps track of it.</summary>
+''' <summary>The listener stores what the agent stand-in sends, and keeps track of it.</summary>
 Public Class ListenerTests
 
     Private Shared ReadOnly Listener As Type = Type.GetType("ListenerZALVAVIA.listener, ListenerZALVAVIA", True)

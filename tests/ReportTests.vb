@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Windows.Forms
 
-''' <summary>R1 to R5: each report lists the rows of db.sqlite; the rules of the change reports.</summary>
+''' <summary>Each report lists the rows of db.sqlite; the rules of the change reports.</summary>
 Public Class ReportTests
 
     ''' <summary>

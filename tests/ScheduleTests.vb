@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports System.Text
 
-''' <summary>L5: the listener's schedule tick starts ReportEngine, which mails its PDF. L6: PurgeDb's cut-off.</summary>
+''' <summary>The listener's schedule tick starts ReportEngine, which mails its PDF. PurgeDb's cut-off.</summary>
 Public Class ScheduleTests
 
     <Fact>

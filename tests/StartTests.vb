@@ -2,7 +2,7 @@ Imports System.Net.Sockets
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>L1, R1 and R6: the programs as the README starts them.</summary>
+''' <summary>The programs as the README starts them.</summary>
 Public Class StartTests
 
     <Fact>

@@ -4,7 +4,7 @@ Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Windows.Forms
 
-''' <summary>Z9: the Config tab's handlers on the loaded main window, behind the licence gate.</summary>
+''' <summary>The Config tab's handlers on the loaded main window, behind the licence gate.</summary>
 Public Class ZalroraConfigTests
     Private form As ZALRORA.FormServer
     Private ReadOnly messages As New List(Of String)

@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 
-''' <summary>Z1-Z6, Z8, Z10: ZALRORA's data tabs show the stored rows, filter them, and print them.</summary>
+''' <summary>ZALRORA's data tabs show the stored rows, filter them, and print them.</summary>
 Public Class ZalroraDataTabsTests
 
     ''' <summary>

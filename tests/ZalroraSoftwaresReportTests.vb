@@ -4,7 +4,7 @@ Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Windows.Forms
 
-''' <summary>Z7: the SoftwaresReport tab builds the software report, approves and uninstalls.</summary>
+''' <summary>The SoftwaresReport tab builds the software report, approves and uninstalls.</summary>
 Public Class ZalroraSoftwaresReportTests
 
     ''' <summary>Raises a control's event as a user's click or key does (OnClick, OnKeyUp).</summary>

@@ -1,7 +1,7 @@
 Imports System.Reflection
 Imports System.Windows.Forms
 
-''' <summary>Z0: ZALRORA's main window opens, with its grids, behind the licence gate.</summary>
+''' <summary>ZALRORA's main window opens, with its grids, behind the licence gate.</summary>
 Public Class ZalroraStartTests
 
     ''' <summary>
