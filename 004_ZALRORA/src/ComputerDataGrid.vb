@@ -175,8 +175,7 @@ Partial Public Class ComputerDataGrid
             FormServer.TextBox1.Text = FormServer.computer
 
         End If
-        ' Column 6 is the approval check box, the same as MassiveApprovedSoftwareColumnIndex.
-        If e.ColumnIndex = 6 Then
+        If e.ColumnIndex = MassiveApprovedSoftwareColumnIndex Then
 
             Dim db As Database = Database.GetInstance()
             Dim Messaggio As String
