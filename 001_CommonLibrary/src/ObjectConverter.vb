@@ -28,6 +28,7 @@ Public Class ObjectConverter
         Try
             Dim stream As New System.IO.MemoryStream(data)
             Dim format As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+            format.Binder = New SnapshotBinder
             Dim dataItem As Object = format.Deserialize(stream)
             Return dataItem
         Catch ex As Exception
@@ -37,6 +38,26 @@ Public Class ObjectConverter
         End Try
 
     End Function
+
+    ''' <summary>
+    ''' Lets through only the types that the sent objects are made of: this library's own, lists
+    ''' and arrays of them, and the ManagementObject field of clsWMI. Any other type fails.
+    ''' </summary>
+    Private Class SnapshotBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            Dim found As Type = Type.GetType(typeName & ", " & assemblyName, True)
+            If Allowed(found) Then Return found
+            Throw New System.Runtime.Serialization.SerializationException("Type not allowed: " & typeName)
+        End Function
+
+        Private Shared Function Allowed(ByVal type As Type) As Boolean
+            If type.IsArray Then Return Allowed(type.GetElementType())
+            If type.IsGenericType AndAlso type.GetGenericTypeDefinition() Is GetType(List(Of )) Then Return Allowed(type.GetGenericArguments()(0))
+            Return type.IsPrimitive OrElse type Is GetType(String) OrElse type Is GetType(System.Management.ManagementObject) OrElse type.Assembly Is GetType(ObjectConverter).Assembly
+        End Function
+    End Class
 
     Private DataString_ As New ByteBuffer
 
