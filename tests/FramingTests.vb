@@ -40,6 +40,26 @@ Public Class FramingTests
         Assert.Null(receiver.riassembla(New ByteBuffer(Nothing)))
         Assert.IsType(Of Ping)(ObjectConverter.ByteArrayToObject(receiver.riassembla(New ByteBuffer(stream)).Data))
         Assert.Null(ObjectConverter.ByteArrayToObject(Packet(stream, 8, 10).Data))
+        ' Only the library's own objects are read back: another type, such as a Uri, is refused.
+        Assert.Null(ObjectConverter.ByteArrayToObject(ObjectConverter.ObjectToByteArray(New Uri("http://example.org/"))))
+    End Sub
+
+    <Fact>
+    Public Sub TwoObjectsInOneSendAreBothRaised()
+        FreshDatabase.Open()
+        Dim server As New SocketServerWMI
+        Dim received As New Concurrent.BlockingCollection(Of Object)
+        AddHandler server.OnObjectReceived, Sub(obj, connectionNumber) received.Add(obj)
+        server.Listen(18889)
+        Dim stream() As Byte = Frames(New PCData.Uninstall("/opt/tool/uninstall", "True", "PC-1"), New Ping)
+        Using client As New Net.Sockets.TcpClient("127.0.0.1", 18889)
+            client.GetStream().Write(stream, 0, stream.Length)
+            Dim first As Object = Nothing, second As Object = Nothing
+            Assert.True(received.TryTake(first, 10000), "no object was raised")
+            Assert.IsType(Of PCData.Uninstall)(first)
+            Assert.True(received.TryTake(second, 10000), "the second object of the send was not raised")
+            Assert.IsType(Of Ping)(second)
+        End Using
     End Sub
 
 End Class
