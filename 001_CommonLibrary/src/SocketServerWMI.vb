@@ -15,8 +15,8 @@ Public Class SocketServerWMI
     Event OnClientDisconnectForError As Declarations.ClientDisconnect
 
     'dichirazione variabile protetta
-    Protected converter_ As New Dictionary(Of Integer, ObjectConverter)
-    Protected timers_ As New Dictionary(Of Integer, SocketTimeoutTimer)
+    Protected converter_ As IDictionary(Of Integer, ObjectConverter) = New Concurrent.ConcurrentDictionary(Of Integer, ObjectConverter)
+    Protected timers_ As IDictionary(Of Integer, SocketTimeoutTimer) = New Concurrent.ConcurrentDictionary(Of Integer, SocketTimeoutTimer)
 
     ' Costruttore 
     Public Sub New()
@@ -116,7 +116,8 @@ Public Class SocketServerWMI
         End If
 
 
-        If buff IsNot Nothing Then
+        ' One chunk can end several packets: each complete one is raised in turn.
+        Do While buff IsNot Nothing
             'converte in Xml dopo riassemblati i pacchetti
             Dim obj As Object = ObjectConverter.ByteArrayToObject(buff.Data)
             If obj Is Nothing Then
@@ -128,13 +129,12 @@ Public Class SocketServerWMI
             If TypeOf (obj) Is Ping Then
                 Console.WriteLine(Now & " - Reciving Ping - Connection Number " & connectionNumber)
                 RaiseEvent OnObjectReceived(obj, connectionNumber)
-                Exit Sub
-            End If
-            If buff IsNot Nothing Then
+            ElseIf buff IsNot Nothing Then
                 RaiseEvent OnObjectReceived(obj, connectionNumber)
                 Console.WriteLine(Now & " - Recived WMI - ConnectionNumber " & connectionNumber)
             End If
-        End If
+            If buff IsNot Nothing Then buff = converter_(connectionNumber).riassembla(New ByteBuffer(New Byte() {}))
+        Loop
 
 
     End Sub
