@@ -14,7 +14,7 @@ Public Class SocketServer
     ' dichirazione variabili.
     Private m_clientCount As Integer = 0
     Private m_mainSocket As Socket
-    Private m_workerSocketList As New Dictionary(Of Integer, Socket)
+    Private m_workerSocketList As IDictionary(Of Integer, Socket) = New Concurrent.ConcurrentDictionary(Of Integer, Socket)
     Private pfnWorkerCallBack As AsyncCallback
 
     Private accept_paket As Boolean = True 'da togliere
@@ -54,9 +54,10 @@ Public Class SocketServer
             'And add to dictionary
             m_workerSocketList.Add(m_clientCount, workerSocket)
 
+            ' the connect handlers run before the first data can arrive
+            RaiseEvent OnClientConnect(m_clientCount)
             ' aspetta per i paket da qualiasi client
             WaitForData(workerSocket, m_clientCount)
-            RaiseEvent OnClientConnect(m_clientCount)
 
             ' riastattiva lisenting per client
 
@@ -64,7 +65,8 @@ Public Class SocketServer
         Catch se As ObjectDisposedException
             Debugger.Log(0, "1", "\n OnClientConnection: Socket has been closed\n")
         Catch se As SocketException
-
+            ' a failed accept must not stop the server accepting the next clients
+            m_mainSocket.BeginAccept(AddressOf InternalOnClientConnect, Nothing)
         End Try
     End Sub
     'fine connect 
