@@ -3,7 +3,7 @@ Imports CommonLibrary
 
 Module listener
 
-    Dim ConnectedClientList As Dictionary(Of Integer, String)
+    Dim ConnectedClientList As IDictionary(Of Integer, String)
 
     Dim db As Database
     Dim queueOBJList As New Queue
@@ -300,7 +300,7 @@ Module listener
         AddHandler server.OnObjectReceived, AddressOf ServerObjectReceived
         AddHandler server.OnClientDisconnect, AddressOf ServerClientDisconnected
 
-        ConnectedClientList = New Dictionary(Of Integer, String)
+        ConnectedClientList = New System.Collections.Concurrent.ConcurrentDictionary(Of Integer, String)
 
         Logger.SetLogLevel(config.ErrorLevel)
         Logger.SetTypeLog(config.RegistryLog)
@@ -383,7 +383,7 @@ Module listener
                 Logger.Log(Logger.ErrorLevel.HIGH_DANGERS, "Connection Refused. Server Restarted")
                 Dim restart_server As Process
                 restart_server = Process.Start(AppDomain.CurrentDomain.BaseDirectory & "ListenerZALVAVIA.exe")
-                restart_server.Kill()
+                Process.GetCurrentProcess().Kill()
 
             End If
         End If
@@ -420,14 +420,13 @@ Module listener
                 Try
 
                     CheckConnected()
-                    System.Collections.Queue.Synchronized(queueOBJList)
-                    System.Collections.Queue.Synchronized(queueConnectionList)
-
-                    Dim oggetto As Object = queueOBJList.Dequeue
-                    Dim connectionNumber As Integer = queueConnectionList.Dequeue
-
-                    System.Collections.Queue.Synchronized(queueOBJList)
-                    System.Collections.Queue.Synchronized(queueConnectionList)
+                    Dim oggetto As Object
+                    Dim connectionNumber As Integer
+                    ' one lock keeps the two queues in step
+                    SyncLock queueOBJList
+                        oggetto = queueOBJList.Dequeue
+                        connectionNumber = queueConnectionList.Dequeue
+                    End SyncLock
 
 
                     Dim myWMI As clsWMI = oggetto
@@ -528,10 +527,10 @@ Module listener
 
     Sub ServerObjectReceived(ByVal obj As Object, ByVal connectionNumber As Integer)
         If TypeOf obj Is clsWMI Then
-            System.Collections.Queue.Synchronized(queueOBJList)
-            System.Collections.Queue.Synchronized(queueConnectionList)
-            queueOBJList.Enqueue(obj)
-            queueConnectionList.Enqueue(connectionNumber)
+            SyncLock queueOBJList
+                queueOBJList.Enqueue(obj)
+                queueConnectionList.Enqueue(connectionNumber)
+            End SyncLock
 
             esegui_queue()
 
