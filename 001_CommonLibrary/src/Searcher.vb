@@ -39,9 +39,9 @@ Public Class Searcher
         colItems = objSWbemServices.ExecQuery("Select * from Win32_Processor")
 
         For Each objItem In colItems
-            ' Every property goes through ToString, so a property returning Nothing throws and
-            ' ends the whole call.
-            Processor = New PCData.Processor(objItem.ProcessorId.ToString, Trim(objItem.Name.ToString), Trim(objItem.Availability.ToString), Trim(objItem.Architecture.ToString), Trim(objItem.CpuStatus.ToString), Trim(objItem.CurrentClockSpeed.ToString), Trim(objItem.MaxClockSpeed.ToString), Trim(objItem.L2CacheSize.ToString), Date.Now)
+            ' A processor with no ProcessorId gets Nothing there and is skipped below. Every other
+            ' property goes through ToString, so one returning Nothing throws and ends the whole call.
+            Processor = New PCData.Processor(CStr(objItem.ProcessorId), Trim(objItem.Name.ToString), Trim(objItem.Availability.ToString), Trim(objItem.Architecture.ToString), Trim(objItem.CpuStatus.ToString), Trim(objItem.CurrentClockSpeed.ToString), Trim(objItem.MaxClockSpeed.ToString), Trim(objItem.L2CacheSize.ToString), Date.Now)
             If Processor.Id_Processor <> Nothing Then
                 listProcessor.Add(Processor)
             End If
