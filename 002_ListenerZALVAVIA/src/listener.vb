@@ -381,8 +381,7 @@ Module listener
             ps = Process.GetProcessesByName("ListenerZALVAVIA")
             If local = False And ps.Length = 1 Then
                 Logger.Log(Logger.ErrorLevel.HIGH_DANGERS, "Connection Refused. Server Restarted")
-                Dim restart_server As Process
-                restart_server = Process.Start(AppDomain.CurrentDomain.BaseDirectory & "ListenerZALVAVIA.exe")
+                Process.Start(AppDomain.CurrentDomain.BaseDirectory & "ListenerZALVAVIA.exe")
                 Process.GetCurrentProcess().Kill()
 
             End If
